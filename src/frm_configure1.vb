@@ -492,10 +492,10 @@ Public Class frm_configure1
 
         ' The name goes straight into the path and must be a valid file name; the text box limits
         ' it to 16 characters. For example, PROCEDURE1 gives C:\VALSAFEN\DATA\PROCEDURE1.amvstd.
-        fname = "C:\VALSAFEN\DATA\" & procedure_name & ".amvstd"
-        finf = "C:\VALSAFEN\DATA\" & procedure_name & ".amvinf"
-        ftrans10 = "C:\VALSAFEN\DATA\" & procedure_name & ".amvtr10"
-        ftrans = "C:\VALSAFEN\DATA\" & procedure_name & ".amvtrans"
+        fname = "C:/VALSAFEN/DATA/" & procedure_name & ".amvstd"
+        finf = "C:/VALSAFEN/DATA/" & procedure_name & ".amvinf"
+        ftrans10 = "C:/VALSAFEN/DATA/" & procedure_name & ".amvtr10"
+        ftrans = "C:/VALSAFEN/DATA/" & procedure_name & ".amvtrans"
 
         s = "PROCEDURE NAME: " & procedure_name & Chr(13) & "ALREADY EXISTS !" & Chr(13) & "DO YOU WISH TO OVERWRITE IT ?" & Chr(13) & "ALL PREVIOUS DATA WILL BE LOST)"
 
@@ -1792,7 +1792,7 @@ Public Class frm_configure1
         Dim temp5 As Int64
         Dim temp_single As Single
 
-        Dim fname As String = "C:\VALSAFEN\VALSAFEN.CFG"
+        Dim fname As String = "C:/VALSAFEN/VALSAFEN.CFG"
 
         ' With no defaults file nothing changes and none of the forms are refreshed.
         If Not File.Exists(fname) Then

@@ -63,7 +63,7 @@ Partial Public Class frm_dataexport
 	Public Sub do_exporttransient_tr10file()
 		Dim t_filename, linetext, t_linedata As String
 		Dim b, c As Short
-		t_filename = "C:\VALSAFEN\DATA\" & (file_procedurename).ToUpper & "_TRANS10.TXT"
+		t_filename = "C:/VALSAFEN/DATA/" & (file_procedurename).ToUpper & "_TRANS10.TXT"
 		Dim MyFile As System.IO.StreamWriter = System.IO.File.CreateText(t_filename)
 		linetext = "PELREVEX 4000 V1.1 - LAST 10 TRANSIENT DATA BLOCKS RECORDED"
 		MyFile.WriteLine(linetext)
@@ -248,7 +248,7 @@ Partial Public Class frm_dataexport
 	Public Sub do_exporttransient_allfile()
 		Dim t_filename, linetext, t_linedata As String
 		Dim b, c As Short
-		t_filename = "C:\VALSAFEN\DATA\" & (file_procedurename).ToUpper & "_TRANSALL.TXT"
+		t_filename = "C:/VALSAFEN/DATA/" & (file_procedurename).ToUpper & "_TRANSALL.TXT"
 		Dim MyFile As System.IO.StreamWriter = System.IO.File.CreateText(t_filename)
 		linetext = "PELREVEX 4000 V1.1 - ALL TRANSIENT DATA BLOCKS RECORDED (" & file_seccount & ")"
 		MyFile.WriteLine(linetext)
@@ -408,7 +408,7 @@ Partial Public Class frm_dataexport
 			' The name is the upper-cased procedure name plus a suffix in a fixed folder. The
 			' folder must already exist because CreateText does not create it, and an earlier file
 			' of the same name is replaced here without asking.
-			t_filename = "C:\VALSAFEN\DATA\" & (file_procedurename).ToUpper & "_AVERAGES.TXT"
+			t_filename = "C:/VALSAFEN/DATA/" & (file_procedurename).ToUpper & "_AVERAGES.TXT"
 			MyFile = System.IO.File.CreateText(t_filename)
 			t_data = "PELREVEX 4000 V1.1 - ALL AVERAGE DATA RECORDED"
 			MyFile.WriteLine(t_data)
@@ -505,7 +505,7 @@ Partial Public Class frm_dataexport
 			Exit Sub
 		End If
 		
-		t_filename = "C:\VALSAFEN\DATA\" & (file_procedurename).ToUpper & "_SUMMARY.TXT"
+		t_filename = "C:/VALSAFEN/DATA/" & (file_procedurename).ToUpper & "_SUMMARY.TXT"
 		
 		' An existing summary file needs a second Yes before CreateText replaces it. Any answer
 		' but Yes leaves it untouched.
@@ -663,7 +663,7 @@ Partial Public Class frm_dataexport
 			System.Windows.Forms.Application.DoEvents()
 			Exit Sub
 		Else
-			t_filename = "C:\VALSAFEN\DATA\" & (file_procedurename).ToUpper & "_PEAKS.TXT"
+			t_filename = "C:/VALSAFEN/DATA/" & (file_procedurename).ToUpper & "_PEAKS.TXT"
 			
 			' An existing file needs a second Yes before it is replaced.
 			If System.IO.File.Exists(t_filename) Then
@@ -745,7 +745,7 @@ Partial Public Class frm_dataexport
 			System.Windows.Forms.Application.DoEvents()
 			Exit Sub
 		Else
-			t_filename = "C:\VALSAFEN\DATA\" & (file_procedurename).ToUpper & "_BKGNDS.TXT"
+			t_filename = "C:/VALSAFEN/DATA/" & (file_procedurename).ToUpper & "_BKGNDS.TXT"
 			
 			If System.IO.File.Exists(t_filename) Then
 				lineheader = "FILE ALREADY EXISTS ! OVERWRITE ? "
@@ -824,7 +824,7 @@ Partial Public Class frm_dataexport
 			System.Windows.Forms.Application.DoEvents()
 			Exit Sub
 		Else
-			t_filename = "C:\VALSAFEN\DATA\" & (file_procedurename).ToUpper & "_OTIMES.TXT"
+			t_filename = "C:/VALSAFEN/DATA/" & (file_procedurename).ToUpper & "_OTIMES.TXT"
 			
 			If System.IO.File.Exists(t_filename) Then
 				lineheader = "FILE ALREADY EXISTS ! OVERWRITE ? "
@@ -913,7 +913,7 @@ Partial Public Class frm_dataexport
 			System.Windows.Forms.Application.DoEvents()
 			Exit Sub
 		Else
-			t_filename = "C:\VALSAFEN\DATA\" & (file_procedurename).ToUpper & "_PKTIMES.TXT"
+			t_filename = "C:/VALSAFEN/DATA/" & (file_procedurename).ToUpper & "_PKTIMES.TXT"
 			
 			If System.IO.File.Exists(t_filename) Then
 				lineheader = "FILE ALREADY EXISTS ! OVERWRITE ? "
@@ -997,7 +997,7 @@ Partial Public Class frm_dataexport
 			System.Windows.Forms.Application.DoEvents()
 			Exit Sub
 		Else
-			t_filename = "C:\VALSAFEN\DATA\" & (file_procedurename).ToUpper & "_BKTIMES.TXT"
+			t_filename = "C:/VALSAFEN/DATA/" & (file_procedurename).ToUpper & "_BKTIMES.TXT"
 			
 			If System.IO.File.Exists(t_filename) Then
 				lineheader = "FILE ALREADY EXISTS ! OVERWRITE ? "
@@ -1080,7 +1080,7 @@ Partial Public Class frm_dataexport
 			Exit Sub
 		End If
 		
-		t_filename = "C:\VALSAFEN\DATA\" & (file_procedurename).ToUpper & "_SDEVS.TXT"
+		t_filename = "C:/VALSAFEN/DATA/" & (file_procedurename).ToUpper & "_SDEVS.TXT"
 		If System.IO.File.Exists(t_filename) Then
 			lineheader = "FILE ALREADY EXISTS ! OVERWRITE ? "
 			linetext = "VALSAFEN V1.1 - STD. DEVS FOR PROCEDURE: " & file_procedurename

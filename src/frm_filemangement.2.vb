@@ -812,7 +812,7 @@ Partial Public Class frm_filemangement
         'OpenFileDialog1
         '
         Me.OpenFileDialog1.DefaultExt = "amvinf"
-        Me.OpenFileDialog1.InitialDirectory = "C:\VALSAFEN\DATA"
+        Me.OpenFileDialog1.InitialDirectory = "C:/VALSAFEN/DATA"
         Me.OpenFileDialog1.ReadOnlyChecked = True
         Me.OpenFileDialog1.Title = "PELREVEX 4000 FILE MANAGEMENT"
         '

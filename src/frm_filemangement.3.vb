@@ -43,7 +43,7 @@ Partial Public Class frm_filemangement
             root = "C:"
         End If
 
-        dirs = "\VALSAFEN\DATA"
+        dirs = "/VALSAFEN/DATA"
         ' file_str holds full paths in the order GetFileSystemEntries returns them, and the pages
         ' slice this array. If the folder does not exist, GetFileSystemEntries throws
         ' DirectoryNotFoundException.
@@ -104,7 +104,7 @@ Partial Public Class frm_filemangement
         Else
             root = "C:"
         End If
-        dirs = "\VALSAFEN\DATA\"
+        dirs = "/VALSAFEN/DATA/"
 
         fmax = 21
 
@@ -128,8 +128,8 @@ Partial Public Class frm_filemangement
 		
 		For j = 0 To fmax - 1
             ' res_str keeps bare names indexed by position on the current page, not by position in
-            ' file_str. Example: "D:\VALSAFEN\DATA\WELD7.amvstd" becomes "WELD7". The trailing
-            ' backslash in dirs also strips the separator.
+            ' file_str. Example: "D:/VALSAFEN/DATA/WELD7.amvstd" becomes "WELD7". The trailing
+            ' slash in dirs also strips the separator.
             res_str(j) = file_str(j + fstart).Replace(root & dirs, "")
             res_str(j) = res_str(j).Replace(".amvstd", "")
             ' Text of the form "<page position>." is removed from the name, e.g. the fourth box on
@@ -320,7 +320,7 @@ Partial Public Class frm_filemangement
         Else
             root = "C:"
         End If
-        dirs = "\VALSAFEN\DATA\"
+        dirs = "/VALSAFEN/DATA/"
 
         mstr = res_str(index)
         file_info_name = root & dirs & mstr & ".amvinf"
@@ -734,7 +734,7 @@ Partial Public Class frm_filemangement
             root = "C:"
         End If
 
-        data_path = "\VALSAFEN\DATA\"
+        data_path = "/VALSAFEN/DATA/"
 
         file_name = root & data_path & proc_name & ".amvstd"
 

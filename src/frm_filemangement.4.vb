@@ -116,7 +116,7 @@ Partial Public Class frm_filemangement
         End If
         ' The drive follows the backup flag: -1 reads from D:, any other value from C:. The folder
         ' and extension must match where the run files are saved.
-        trans_str = tempchan_str + "\VALSAFEN\DATA\" + filename_str + ".amvtrans"
+        trans_str = tempchan_str + "/VALSAFEN/DATA/" + filename_str + ".amvtrans"
         ' FileMode.Open requires an existing file, so a missing file is reported and nothing is
         ' opened.
         If System.IO.File.Exists(trans_str) = False Then
@@ -306,7 +306,7 @@ print_transgot:
         Else
             tempchan_str = CStr("C:")
         End If
-        trans_str = tempchan_str + "\VALSAFEN\DATA\" + filename_str + ".amvtr10"
+        trans_str = tempchan_str + "/VALSAFEN/DATA/" + filename_str + ".amvtr10"
         If System.IO.File.Exists(trans_str) = False Then
             say_message("TRANSIENT DATA NOT AVAILABLE !", 30, 0)
             Exit Sub

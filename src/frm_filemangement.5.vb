@@ -32,7 +32,7 @@ Partial Public Class frm_filemangement
             driverstr = "C:"
         End If
 
-        filename = driverstr & "\VALSAFEN\DATA\" & procname & ".amvstd"
+        filename = driverstr & "/VALSAFEN/DATA/" & procname & ".amvstd"
 
 
 
@@ -380,9 +380,9 @@ Partial Public Class frm_filemangement
 
         Dim target_dir As String
 
-        root_dir = "\VALSAFEN"
-        target_dir = "\VALSAFEN\DATA"
-        hold_dir = "\VALSAFEN\DATA\"
+        root_dir = "/VALSAFEN"
+        target_dir = "/VALSAFEN/DATA"
+        hold_dir = "/VALSAFEN/DATA/"
 
         procname = txt_procname.Text
 
@@ -732,12 +732,12 @@ Partial Public Class frm_filemangement
 
         Dim target_dir As String
 
-        target_dir = "\VALSAFEN\DATA\"
+        target_dir = "/VALSAFEN/DATA/"
 
         Dim destination_drive As String
 
         procname = txt_procname.Text
-        destination_drive = drv & "\VALSAFEN\DATA\"
+        destination_drive = drv & "/VALSAFEN/DATA/"
 
         filepath = drv & target_dir & procname & ".amvstd"
         filepathinf = drv & target_dir & procname & ".amvinf"
@@ -843,7 +843,7 @@ Partial Public Class frm_filemangement
             Exit Sub
         End If
 
-        backup_dir = "D:\VALSAFEN\DATA"
+        backup_dir = "D:/VALSAFEN/DATA"
 
         ' view_backup is set only after the backup DATA folder is found, so a failed check leaves
         ' the local view in place.

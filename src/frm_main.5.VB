@@ -27,7 +27,7 @@ Partial Public Class frm_main
         If log_chan7 Then ch_selected(6) = -1
         If log_chan8 Then ch_selected(7) = -1
 
-        tempstr = "C:\VALSAFEN\DATA\" & procedure_name & ".amvstd"
+        tempstr = "C:/VALSAFEN/DATA/" & procedure_name & ".amvstd"
         myfile = New System.IO.FileStream(tempstr, System.IO.FileMode.Append)
         mywrite = New System.IO.BinaryWriter(myfile)
 
@@ -144,7 +144,7 @@ Partial Public Class frm_main
         If log_chan7 Then ch_selected(6) = -1
         If log_chan8 Then ch_selected(7) = -1
 
-        tempstr = "C:\VALSAFEN\DATA\" & procedure_name & ".amvtr10"
+        tempstr = "C:/VALSAFEN/DATA/" & procedure_name & ".amvtr10"
         myfile = New System.IO.FileStream(tempstr, System.IO.FileMode.Append)
         mywrite = New System.IO.BinaryWriter(myfile)
 
@@ -197,7 +197,7 @@ Partial Public Class frm_main
         If log_chan8 Then ch_selected(7) = -1
 
 
-        tempstr = "C:\VALSAFEN\DATA\" & procedure_name & ".amvtrans"
+        tempstr = "C:/VALSAFEN/DATA/" & procedure_name & ".amvtrans"
         myfile = New System.IO.FileStream(tempstr, System.IO.FileMode.Append)
         mywrite = New System.IO.BinaryWriter(myfile)
 
@@ -262,15 +262,15 @@ Partial Public Class frm_main
         marker = "END OF CONFIG"
         Select Case type
             Case 0  'initial creation
-                tempstr = "C:\VALSAFEN\DATA\" & procedure_name & ".amvinf"
+                tempstr = "C:/VALSAFEN/DATA/" & procedure_name & ".amvinf"
             Case 1  'standard type
-                tempstr = "C:\VALSAFEN\DATA\" & procedure_name & ".amvstd"
+                tempstr = "C:/VALSAFEN/DATA/" & procedure_name & ".amvstd"
             Case 2  'transient type
-                tempstr = "C:\VALSAFEN\DATA\" & procedure_name & ".amvtrans"
+                tempstr = "C:/VALSAFEN/DATA/" & procedure_name & ".amvtrans"
             Case 3  'transient 10 block type
-                tempstr = "C:\VALSAFEN\DATA\" & procedure_name & ".amvtr10"
+                tempstr = "C:/VALSAFEN/DATA/" & procedure_name & ".amvtr10"
             Case 4  'config file
-                tempstr = "C:\VALSAFEN\VALSAFEN.CFG"
+                tempstr = "C:/VALSAFEN/VALSAFEN.CFG"
         End Select
 
         If System.IO.File.Exists(tempstr) Then Kill(tempstr)

@@ -599,11 +599,11 @@ Module valsafen_1
         System.Windows.Forms.Application.DoEvents()
 
         'create default directories for the file system
-        If (System.IO.Directory.Exists("C:\VALSAFEN\") = False) Then
-            MkDir("C:\VALSAFEN\")
+        If (System.IO.Directory.Exists("C:/VALSAFEN/") = False) Then
+            MkDir("C:/VALSAFEN/")
         End If
-        If (System.IO.Directory.Exists("C:\VALSAFEN\DATA") = False) Then
-            MkDir("C:\VALSAFEN\DATA")
+        If (System.IO.Directory.Exists("C:/VALSAFEN/DATA") = False) Then
+            MkDir("C:/VALSAFEN/DATA")
         End If
         ' Both branches must set no_hardware before anything reads it. Being an Integer, it
         ' receives -1 for True and 0 for False.
