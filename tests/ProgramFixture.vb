@@ -13,4 +13,27 @@ Public MustInherit Class ProgramFixture
         Directory.SetCurrentDirectory(work)
         valsafen.do_initialise()
     End Sub
+
+    ''' <summary>
+    ''' Answers the next message box that the program opens with the given button, and returns its
+    ''' text once it has been answered (read it after the call that opened the box).
+    ''' </summary>
+    Protected Shared Function AnswerMsgBox(ByVal answer As DialogResult) As Func(Of String)
+        Dim seen As String = Nothing
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick,
+            Sub()
+                For Each f As Form In Application.OpenForms
+                    If f.Modal AndAlso TypeOf f IsNot frm_keybd Then
+                        t.Stop()
+                        Dim message = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                        seen = If(message Is Nothing, f.Text, CStr(message.GetValue(f)))
+                        f.DialogResult = answer
+                        Exit For
+                    End If
+                Next
+            End Sub
+        t.Start()
+        Return Function() seen
+    End Function
 End Class
