@@ -1804,17 +1804,17 @@ Public Class frm_configure1
         a = New FileStream(fname, FileMode.Open)
         r = New BinaryReader(a)
 
-        ' x1, temp5, fname1 and the residual_str reads only step past fields that are not used
+        ' x1, temp5 and the residual_str reads only step past fields that are not used
         ' here. Removing any of them shifts every later field.
         x1 = r.ReadString()
 
         temp5 = r.ReadInt64()
 
-        fname1 = r.ReadString()
-        residual_str = r.ReadString()
-        temp_single = r.ReadSingle()
-        residual_str = r.ReadString()
-        residual_str = r.ReadString()
+        serial_num = RTrim(r.ReadString())
+        purchase_date = RTrim(r.ReadString())
+        sw_version = r.ReadSingle()
+        lastcal_date = RTrim(r.ReadString())
+        nextcal_date = RTrim(r.ReadString())
         residual_str = r.ReadString()
         residual_str = r.ReadString()
         residual_str = r.ReadString()

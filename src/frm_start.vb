@@ -349,6 +349,11 @@ Public Class frm_start
         ' timer_init would tick again and re-enter this method.
         timer_init.Enabled = False
         valsafen.do_initialise()
+        lbl_serialnum.Text = valsafen.serial_num : txt_serialnum.Text = valsafen.serial_num
+        lbl_purchasedate.Text = valsafen.purchase_date : txt_purchasedate.Text = valsafen.purchase_date
+        lbl_swversion.Text = valsafen.sw_version : txt_swversion.Text = valsafen.sw_version
+        lbl_lastcaldate.Text = valsafen.lastcal_date : txt_lastcaldate.Text = valsafen.lastcal_date
+        lbl_nextcaldate.Text = valsafen.nextcal_date : txt_nextcaldate.Text = valsafen.nextcal_date
         clear_message(3)
         cmd_gotonext.Enabled = True
         cmd_changelang.Enabled = True
