@@ -35,7 +35,7 @@ Partial Class frm_main
     Private lcnt As Integer = 0
     Private blkintv_flag As Object = False
     Public Shared triggered As Integer = -1
-    Public Shared trigger_prev As Integer = -1
+    Public Shared trigger_prev As Integer = 0
     Public Shared sim_mode As Boolean = False
 
     Public Sub New()
