@@ -469,6 +469,7 @@ Waitlabel:
 		' One pass per sample frame of num_chans readings, e.g. block_size 100 with 3 channels
 		' gives numa 300, dbase 0, 3 ... 297 and numd 0 to 99.
 		For dbase = 0 To numa - num_chans Step num_chans
+			abase = dbase - 1
 			If log_chan1 = True Then
 				abase = dbase
 				onesec_buffer(0, numd) = (ad_bufr(abase) * c_ch1) - offset_ch1

@@ -12,7 +12,7 @@ Public Class LoggingTests
     Private Shared ReadOnly Saved As String() = {"log_chan1", "log_chan2", "log_chan3", "log_chan4", "log_chan5",
         "log_chan6", "log_chan7", "log_chan8", "num_chans", "block_size", "save_option", "process_pulsed",
         "process_ac", "trig_chan", "trig_lev1", "trig_lev2", "trig_delay", "blk_interval", "procedure_name",
-        "offset_ch1", "hi_factor", "weld_length", "alarms_on", "chan_alarm1min", "chan_alarm1max", "chan_alarm2min", "chan_alarm2max"}
+        "offset_ch1", "offset_ch2", "offset_ch3", "no_hardware", "ad_bufr", "hi_factor", "weld_length", "alarms_on", "chan_alarm1min", "chan_alarm1max", "chan_alarm2min", "chan_alarm2max"}
     Private ReadOnly before As New Dictionary(Of String, Object)
     Private ReadOnly m As frm_main = valsafen.form_main
     Private mainShown As Boolean
@@ -250,6 +250,23 @@ Public Class LoggingTests
         Finally
             Environment.SetEnvironmentVariable("EDRE_SERIAL", Nothing)
             m.do_formload()
+            Restore()
+        End Try
+    End Sub
+
+    ''' <summary>Job 5: with channel 1 off, each logged channel still reads its own slot of a frame.</summary>
+    <Fact>
+    Public Sub CardConversionWithChannel1OffReadsEachChannelsOwnSlot()
+        Quiet("LOGCARD3")
+        Try
+            valsafen.no_hardware = 0
+            valsafen.log_chan1 = False : valsafen.num_chans = 2 : valsafen.block_size = 2
+            valsafen.offset_ch2 = 0 : valsafen.offset_ch3 = 0
+            valsafen.ad_bufr = {1000000, 2000000, 3000000, 4000000}
+            m.do_transfer_a2ddata(0)
+            Assert.Equal(3000000 * valsafen.gain_ch2 / 10000000, valsafen.onesec_buffer(1, 1), 3)
+            Assert.Equal(4000000 * valsafen.gain_ch3 / 10000000, valsafen.onesec_buffer(2, 1), 3)
+        Finally
             Restore()
         End Try
     End Sub
