@@ -600,6 +600,7 @@ Public Class frm_advancedconfig
             If (valsafen.trig_chan <> 2) Then
                 do_inittlev()
                 valsafen.trig_chan = 2
+                do_tlev1(-1)
                 lbl_settriglev1.Text = "Trigger Amps (A)"
             End If
             do_change_trigcolors()
