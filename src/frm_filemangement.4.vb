@@ -148,6 +148,7 @@ Partial Public Class frm_filemangement
         temp_str = RTrim(file_readb.ReadString)
         temp_str = RTrim(file_readb.ReadString)
         temp_str = RTrim(file_readb.ReadString)
+        temp_str = RTrim(file_readb.ReadString)
         temp_int32 = file_readb.ReadInt32
         temp_int32 = file_readb.ReadInt32
         temp_int32 = file_readb.ReadInt32
@@ -276,7 +277,7 @@ print_transgot:
     End Sub
     ''' <summary>
     ''' Loads the ten-section transient file using the same header layout as the main file. The file
-    ''' length is not checked here. Exactly 10 sections of block_size points are read for each
+    ''' length is not checked here. Exactly 10 sections of file_blocksize points are read for each
     ''' logged channel into file_transbuffers, which must already be large enough.
     ''' </summary>
     Public Sub get_10blockdata()
@@ -322,6 +323,7 @@ print_transgot:
         temp_str = file_readb.ReadString
         temp_str = RTrim(file_readb.ReadString)
         temp_single = file_readb.ReadSingle
+        temp_str = RTrim(file_readb.ReadString)
         temp_str = RTrim(file_readb.ReadString)
         temp_str = RTrim(file_readb.ReadString)
         temp_str = RTrim(file_readb.ReadString)
@@ -405,7 +407,7 @@ print_transgot:
             ch_loop = 0
             Do
                 If file_chlog(ch_loop) = True Then
-                    For block_loop = 0 To block_size - 1
+                    For block_loop = 0 To file_blocksize - 1
                         file_transbuffers(section_loop, ch_loop, block_loop) = file_readb.ReadSingle
                     Next
                 End If
