@@ -504,8 +504,8 @@ Partial Public Class frm_analysis1
     End Sub
     ''' <summary>
     ''' Draws one channel enlarged in WinChartViewer5 and hides the four small viewers. The arrays
-    ''' hold file_blocksize + 1 points, and the last point repeats the previous one. block_size must
-    ''' be at least 1 and no more than file_blocksize.
+    ''' hold file_blocksize + 1 points, and the last point repeats the previous one. file_blocksize
+    ''' must be at least 1.
     ''' </summary>
     Public Sub do_filezoomgraph(ByVal ch As Integer)
         Dim cz As XYChart
@@ -541,14 +541,14 @@ Partial Public Class frm_analysis1
         Next
 
         discount = 0
-        For i = 0 To block_size - 1
+        For i = 0 To file_blocksize - 1
             curveY(discount) = file_onesecbuffer(ch, i)
             discount = discount + 1
         Next
         curveY(discount) = curveY(discount - 1)
 
         discount = 0
-        For i = 0 To block_size - 1
+        For i = 0 To file_blocksize - 1
             ' Each sample of one channel is num_chans / srate_freq seconds after the previous one.
             ' With 8 channels at 8000, point i sits at i ms.
             curveX(discount) = (i * 1000.0 * num_chans) / srate_freq
