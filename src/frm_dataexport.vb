@@ -549,7 +549,7 @@ Partial Public Class frm_dataexport
 		MyFile.WriteLine(t_data)
 		t_data = "TOTAL ARC DURATION: " & file_seccount
 		MyFile.WriteLine(t_data)
-		t_data = "WELD LENGTH: " & weld_length
+		t_data = "WELD LENGTH: " & file_weldlength
 		MyFile.WriteLine(t_data)
 		t_data = "ARC ENERGY: " & file_arcenergy
 		MyFile.WriteLine(t_data)
