@@ -49,7 +49,7 @@ Partial Public Class frm_analysis1
 		' result of 8 displays as "2 s".
 		lbl_blkint.Text = CStr(do_calcblockintervalreal(file_blkinterval) * 0.25) & " s"
 
-		lbl_srate.Text = CStr(srate_freq)
+		lbl_srate.Text = CStr(file_sratefreq)
 		lbl_trigch.Text = get_trigch
 		lbl_trigdel.Text = CStr(file_trigdelay)
 		

@@ -77,9 +77,9 @@ Partial Public Class frm_analysis1
                     ca = valsafen_1.file_meandata(jx, lx) - valsafen_1.file_meanarc(jx, ix)
                     valsafen_1.file_sdsum(jx, ix) += ca * ca
                     jc += 1
-                    ' An arc ends when the counter reaches its duration minus 1. The counter then
+                    ' An arc ends when the counter reaches its duration. The counter then
                     ' restarts and the next arc's totals are cleared.
-                    If jc = valsafen_1.file_arcduration(ix) - 1 Then
+                    If jc = valsafen_1.file_arcduration(ix) Then
                         valsafen_1.file_sdarc(jx, ix) = Math.Sqrt(valsafen_1.file_sdsum(jx, ix) / valsafen_1.file_arcduration(ix))
                         valsafen_1.file_sdasum(jx) += valsafen_1.file_sdarc(jx, ix)
                         ix += 1
