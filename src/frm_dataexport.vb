@@ -862,13 +862,10 @@ Partial Public Class frm_dataexport
 					t_linedata = i + 1
 					For c = 0 To 7
 						If file_chlog(c) = True Then
-							' Scales the block's mean peak figure by 1000 * file_numchans /
-							' file_sratefreq. For example, 50 with 4 channels at 10000 gives 50 *
-							' 4000 / 10000 = 20. The result is held in a Single, and a zero
-							' file_sratefreq gives an infinite value that CLng below cannot
-							' convert.
-							pkspeed = (CDbl(file_meanpktime(c, t_block)) * (1000 * file_numchans) / file_sratefreq)
-							bkspeed = (CDbl(file_meanbktime(c, t_block)) * (1000 * file_numchans) / file_sratefreq)
+							' The block's mean peak and background times, already in ms since
+							' do_getprocdata converted them on load.
+							pkspeed = CDbl(file_meanpktime(c, t_block))
+							bkspeed = CDbl(file_meanbktime(c, t_block))
 							' Peak and background are added before rounding, so the figure can
 							' differ by 0.01 from the sum of the two rounded exports.
 							t_linedata = t_linedata & vbTab & CLng((pkspeed + bkspeed) * 100) / 100
@@ -951,10 +948,8 @@ Partial Public Class frm_dataexport
 					t_linedata = i + 1
 					For c = 0 To 7
 						If file_chlog(c) = True Then
-							' Same scaling as the overall times export, without the background
-							' term. For example, 30 with 2 channels at 5000 gives 30 * 2000 / 5000
-							' = 12.
-							pkspeed = (CDbl(file_meanpktime(c, t_block)) * (1000 * file_numchans) / file_sratefreq)
+							' Same as the overall times export, without the background term.
+							pkspeed = CDbl(file_meanpktime(c, t_block))
 							t_linedata = t_linedata & vbTab & CLng(pkspeed * 100) / 100
 						Else
 							t_linedata = t_linedata & vbTab
@@ -1035,9 +1030,8 @@ Partial Public Class frm_dataexport
 					t_linedata = i + 1
 					For c = 0 To 7
 						If file_chlog(c) = True Then
-							' Same scaling as the overall times export, applied only to the
-							' background figure.
-							bkspeed = (CDbl(file_meanbktime(c, t_block)) * (1000 * file_numchans) / file_sratefreq)
+							' Same as the overall times export, the background figure only.
+							bkspeed = CDbl(file_meanbktime(c, t_block))
 							t_linedata = t_linedata & vbTab & CLng(bkspeed * 100) / 100
 						Else
 							t_linedata = t_linedata & vbTab

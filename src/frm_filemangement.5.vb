@@ -320,7 +320,12 @@ Partial Public Class frm_filemangement
                                 file_meanpklev(k, i) = br.ReadSingle
                                 file_meanbklev(k, i) = br.ReadSingle
                                 file_meanpktime(k, i) = br.ReadSingle
+                                ' Scales the stored pulse time by 1000 * file_numchans /
+                                ' file_sratefreq. For example, with 4 channels and file_sratefreq
+                                ' 20000 the factor is 0.2, so a stored 50 becomes 10.
+                                file_meanpktime(k, i) = file_meanpktime(k, i) * ((1000 * file_numchans) / file_sratefreq)
                                 file_meanbktime(k, i) = br.ReadSingle
+                                file_meanbktime(k, i) = file_meanbktime(k, i) * ((1000 * file_numchans) / file_sratefreq)
                             End If
                         Next
                     End If
