@@ -74,13 +74,8 @@ Public Class AnalysisDataTests
     End Sub
 
     Private Shared Sub ClockTickAndLoop()
-        Click(form_main, "timer_clock_Tick")
+        Fire(form_main, "timer_clock_Tick")
         form_main.do_main_loop()
-    End Sub
-
-    ''' <summary>Runs a form's private click or tick handler.</summary>
-    Private Shared Sub Click(ByVal target As Object, ByVal handler As String)
-        target.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, New Object() {Nothing, EventArgs.Empty})
     End Sub
 
     ''' <summary>Loads a procedure as DATA MANAGEMENT does: list, choose the name, LOAD, Yes.</summary>
@@ -145,10 +140,10 @@ Public Class AnalysisDataTests
     ''' <summary>Selects a statistics page on the export screen with its PREV/NEXT buttons.</summary>
     Private Shared Sub StatsPage(ByVal page As Integer)
         For n As Integer = 1 To 5
-            Click(form_dataexport, "cmd_prevstats_Click")
+            Fire(form_dataexport, "cmd_prevstats_Click")
         Next
         For n As Integer = 1 To page
-            Click(form_dataexport, "cmd_nextstats_Click")
+            Fire(form_dataexport, "cmd_nextstats_Click")
         Next
     End Sub
 
@@ -303,12 +298,12 @@ Public Class AnalysisDataTests
         Assert.Equal(21, VisibleBoxes().Count)
         Assert.True(form_filemanagement.cmd_moreright.Visible)
         Assert.False(form_filemanagement.cmd_moreleft.Visible)
-        Click(form_filemanagement, "cmd_moreright_Click")
+        Fire(form_filemanagement, "cmd_moreright_Click")
         Assert.Equal("Page 2 of 2", form_filemanagement.lbl_pageno.Text)
         Assert.Equal(n - 21, VisibleBoxes().Count)
         Assert.False(form_filemanagement.cmd_moreright.Visible)
         Assert.True(form_filemanagement.cmd_moreleft.Visible)
-        Click(form_filemanagement, "cmd_moreleft_Click")
+        Fire(form_filemanagement, "cmd_moreleft_Click")
         Assert.Equal("Page 1 of 2", form_filemanagement.lbl_pageno.Text)
         For Each name As String In made
             For Each f As String In Directory.GetFiles(Data, name & ".*")
@@ -361,10 +356,10 @@ Public Class AnalysisDataTests
         Assert.True(s.Visible)
         Assert.Equal("2", s.txt_arccount.Text)
         Assert.Equal(CStr(CLng(file_meanproc(0) * 10) / 10), s.lbl_average1.Text)
-        Click(s, "cmd_indview_Click")
+        Fire(s, "cmd_indview_Click")
         Assert.Equal("ARC: 1", s.lbl_arcno.Text)
         Assert.Equal(CStr(CLng(file_meanarc(0, 0) * 10) / 10), s.lbl_average1.Text)
-        Click(s, "cmd_nextarc_Click")
+        Fire(s, "cmd_nextarc_Click")
         Assert.Equal("ARC: 2", s.lbl_arcno.Text)
         Assert.Equal(CStr(CLng(file_meanarc(0, 1) * 10) / 10), s.lbl_average1.Text)
         Assert.False(s.cmd_nextarc.Visible)
@@ -372,11 +367,11 @@ Public Class AnalysisDataTests
         Assert.True(s.group_pulsedata.Visible)
         s.do_dispch14()
         Assert.Equal(CStr(CLng(file_meanarc(4, 1) * 10) / 10), s.lbl_avg15.Text)
-        Click(s, "cmd_prevarc_Click")
+        Fire(s, "cmd_prevarc_Click")
         Assert.Equal("ARC: 1", s.lbl_arcno.Text)
         Assert.Equal(CStr(CLng(file_meanarcpklev(0, 0) * 10) / 10), s.lbl_pklev15.Text)
-        Click(s, "cmd_indview_Click")
-        Click(s, "cmd_returntolog_Click")
+        Fire(s, "cmd_indview_Click")
+        Fire(s, "cmd_returntolog_Click")
         Assert.False(s.Visible)
         Assert.True(form_analysis1.Visible)
         form_analysis1.Hide()
@@ -388,7 +383,7 @@ Public Class AnalysisDataTests
     Public Sub EachExportButtonWritesItsFileWithTheLoadedValues()
         LoadProcedure("ANPULSE")
         form_analysis1.do_waveforms()
-        Click(form_analysis1, "cmd_dataexport_Click")
+        Fire(form_analysis1, "cmd_dataexport_Click")
         Dim x As frm_dataexport = form_dataexport
         Assert.True(x.Visible)
         Assert.Equal("PROCEDURE: ANPULSE", x.lbl_procedurename.Text)

@@ -82,10 +82,6 @@ Public Class LoggingTests
         m.timer_mainloop.Enabled = False
     End Sub
 
-    Private Shared Sub Click(ByVal b As Button)
-        GetType(Button).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(b, {EventArgs.Empty})
-    End Sub
-
     ' Private helper: pixels in rows y0 to y1 (x from 35 on, past the legend) whose colour leans
     ' to the given one: green for the standard waveforms, purple for zoom and trends.
     Private Shared Function LinePixels(ByVal img As Image, ByVal purple As Boolean, ByVal y0 As Integer, ByVal y1 As Integer) As Integer
@@ -199,11 +195,11 @@ Public Class LoggingTests
     Public Sub ScopeModeShowsValuesWithoutLoggingAnArc()
         Quiet("LOGSCOPE")
         Try
-            Click(m.cmd_scopemode)
+            Press(m.cmd_scopemode)
             Assert.True(m.lbl_scopemode.Visible)
             Block(True)
             Assert.Equal({"0", "60"}, {CStr(valsafen.arc_count), m.lbl_ch1.Text})
-            Click(m.cmd_scopemode)
+            Press(m.cmd_scopemode)
             Assert.False(m.lbl_scopemode.Visible)
         Finally
             Restore()
@@ -301,14 +297,14 @@ Public Class LoggingTests
             m.do_status()
             Assert.True(s.Visible And Not m.Visible)
             Assert.Equal({"2", "2", "60", "2"}, {s.lbl_arcno.Text, s.lbl_arcduration.Text, s.lbl_average1.Text, s.lbl_failuresred2.Text})
-            Click(s.cmd_prevarcno)
+            Press(s.cmd_prevarcno)
             Assert.Equal({"1", "3", "3"}, {s.lbl_arcno.Text, s.lbl_arcduration.Text, s.lbl_failuresred2.Text})
-            Click(s.cmd_nextarcno)
-            Click(s.cmd_nextarcno)
+            Press(s.cmd_nextarcno)
+            Press(s.cmd_nextarcno)
             Assert.Equal({"2", "2"}, {s.lbl_arcno.Text, s.lbl_arcduration.Text})
-            Click(s.cmd_viewwhat)
+            Press(s.cmd_viewwhat)
             Assert.Equal({"OVERALL AVERAGES (DC)", "5"}, {s.lbl_viewwhat.Text, s.lbl_failuresred2.Text})
-            Click(s.cmd_returntolog)
+            Press(s.cmd_returntolog)
             Assert.True(m.Visible And Not s.Visible)
             Assert.Equal(1, valsafen.menu_return)
         Finally
@@ -328,14 +324,14 @@ Public Class LoggingTests
             Block(True) : Block(True) : Block(False)
             m.do_status()
             Assert.True(s.cmd_viewpulse.Visible)
-            Click(s.cmd_viewpulse)
+            Press(s.cmd_viewpulse)
             ' Square wave 80/40 V in runs of 64 samples, 3 channels at 20000 Hz: 0.15 ms a sample.
             Assert.True(s.group_pulsedata.Visible)
             Assert.Equal({"80", "40", "8.4", "9.6", "800"},
                          {s.lbl_pklev15.Text, s.lbl_bklev15.Text, s.lbl_pktime15.Text, s.lbl_bktime15.Text, s.lbl_pklev26.Text})
-            Click(s.cmd_chs5to8)
+            Press(s.cmd_chs5to8)
             Assert.Equal(valsafen.chan_name5, s.lbl_hdrch15.Text)
-            Click(s.cmd_chs5to8)
+            Press(s.cmd_chs5to8)
             Assert.Equal(valsafen.chan_name1, s.lbl_hdrch15.Text)
         Finally
             Restore()
@@ -348,11 +344,11 @@ Public Class LoggingTests
         Quiet("LOGGUARD")
         Try
             m.do_status()
-            Click(m.cmd_procdone)
+            Press(m.cmd_procdone)
             Assert.False(valsafen.form_status.Visible Or valsafen.form_procdone.Visible)
             Block(True) : Block(False)
             Dim asked = AnswerMsgBox(DialogResult.No)
-            Click(m.cmd_procdone)
+            Press(m.cmd_procdone)
             Assert.StartsWith("PROCEDURE COMPLETE ?", asked())
             Assert.False(valsafen.form_procdone.Visible)
             Assert.True(m.Visible)
@@ -373,7 +369,7 @@ Public Class LoggingTests
             Block(True) : Block(True) : Block(True) : Block(False)
             valsafen.arc_duration_real(0) = 12.5F
             AnswerMsgBox(DialogResult.Yes)
-            Click(m.cmd_procdone)
+            Press(m.cmd_procdone)
             Assert.True(p.Visible)
             Assert.Equal({"60", "600", "15.01", "INVAL"}, {p.lbl_average1.Text, p.lbl_average2.Text, p.lbl_average3.Text, p.lbl_arcenergy.Text})
             p.txt_weldlength.Text = "200"
@@ -385,7 +381,7 @@ Public Class LoggingTests
             Assert.Equal(h + 20 + 3 * (4 + 32 + 8) + 3 * 3 * 4, FileLen(DataFile(".amvstd")))
             Assert.Equal(h + 10 * 3 * 1024 * 4, FileLen(DataFile(".amvtr10")))
             Assert.Equal(h + 3 * 3 * 1024 * 4, FileLen(DataFile(".amvtrans")))
-            Click(p.cmd_gotonewproc)
+            Press(p.cmd_gotonewproc)
             Assert.True(valsafen.form_configure.Visible And Not p.Visible)
             Assert.Equal({0, 0}, {valsafen.arc_count, valsafen.proc_done})
             valsafen.procedure_name = "LOGNEXT"

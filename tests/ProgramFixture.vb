@@ -14,6 +14,20 @@ Public MustInherit Class ProgramFixture
         valsafen.do_initialise()
     End Sub
 
+    ''' <summary>Raises a control's event as the user's action would, so the form's own handler runs.</summary>
+    Protected Shared Sub Raise(ByVal c As Control, ByVal onEvent As String, ByVal e As EventArgs)
+        c.GetType().GetMethod(onEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
+    End Sub
+
+    Protected Shared Sub Press(ByVal c As Control)
+        Raise(c, "OnClick", EventArgs.Empty)
+    End Sub
+
+    ''' <summary>Runs a form's private event handler (click, key or tick) by its name.</summary>
+    Protected Shared Sub Fire(ByVal form As Object, ByVal handler As String, Optional ByVal e As EventArgs = Nothing)
+        form.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, New Object() {form, If(e, EventArgs.Empty)})
+    End Sub
+
     ''' <summary>
     ''' Answers the next message box that the program opens with the given button, and returns its
     ''' text once it has been answered (read it after the call that opened the box).

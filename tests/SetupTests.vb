@@ -242,15 +242,6 @@ Public Class SetupTests
         End Try
     End Sub
 
-    ''' <summary>Raises a control's event as the user's action would, so the form's own handler runs.</summary>
-    Private Shared Sub Raise(ByVal c As Control, ByVal onEvent As String, ByVal e As EventArgs)
-        c.GetType().GetMethod(onEvent, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
-    End Sub
-
-    Private Shared Sub Press(ByVal c As Control)
-        Raise(c, "OnClick", EventArgs.Empty)
-    End Sub
-
     ''' <summary>Types a value into a box and leaves it, as LostFocus copies it into its global.</summary>
     Private Shared Sub Leave(ByVal box As TextBox, ByVal text As String)
         box.Text = text

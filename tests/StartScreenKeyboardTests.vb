@@ -6,11 +6,6 @@ Public Class StartScreenKeyboardTests
 
     Private Const Cfg As String = "C:/VALSAFEN/VALSAFEN.CFG"
 
-    ''' <summary>Runs a form's private event handler, as a click or key on the control would.</summary>
-    Private Shared Sub Fire(ByVal form As Object, ByVal handler As String, Optional ByVal e As EventArgs = Nothing)
-        form.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, New Object() {form, If(e, EventArgs.Empty)})
-    End Sub
-
     Private Shared Sub PressEnter(ByVal form As Object, ByVal box As TextBox, ByVal text As String)
         box.Text = text
         Fire(form, box.Name & "_KeyPress", New KeyPressEventArgs(Chr(13)))
