@@ -847,7 +847,7 @@ Partial Public Class frm_analysis1
         '
         Me.lbl_ch8.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.lbl_ch8.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.lbl_ch8.Font = New System.Drawing.Font("Arial Black", 40.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl_ch8.Font = New System.Drawing.Font("Arial Black", 32.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl_ch8.ForeColor = System.Drawing.Color.PaleGreen
         Me.lbl_ch8.Location = New System.Drawing.Point(248, 328)
         Me.lbl_ch8.Name = "lbl_ch8"
@@ -860,7 +860,7 @@ Partial Public Class frm_analysis1
         '
         Me.lbl_ch8h.BackColor = System.Drawing.Color.LightSteelBlue
         Me.lbl_ch8h.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.lbl_ch8h.Font = New System.Drawing.Font("Arial Black", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl_ch8h.Font = New System.Drawing.Font("Arial Black", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl_ch8h.ForeColor = System.Drawing.SystemColors.HotTrack
         Me.lbl_ch8h.Location = New System.Drawing.Point(240, 304)
         Me.lbl_ch8h.Name = "lbl_ch8h"
@@ -873,7 +873,7 @@ Partial Public Class frm_analysis1
         '
         Me.lbl_ch7.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.lbl_ch7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.lbl_ch7.Font = New System.Drawing.Font("Arial Black", 40.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl_ch7.Font = New System.Drawing.Font("Arial Black", 32.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl_ch7.ForeColor = System.Drawing.Color.PaleGreen
         Me.lbl_ch7.Location = New System.Drawing.Point(24, 328)
         Me.lbl_ch7.Name = "lbl_ch7"
@@ -886,7 +886,7 @@ Partial Public Class frm_analysis1
         '
         Me.lbl_ch7h.BackColor = System.Drawing.Color.LightSteelBlue
         Me.lbl_ch7h.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.lbl_ch7h.Font = New System.Drawing.Font("Arial Black", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl_ch7h.Font = New System.Drawing.Font("Arial Black", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl_ch7h.ForeColor = System.Drawing.SystemColors.HotTrack
         Me.lbl_ch7h.Location = New System.Drawing.Point(16, 304)
         Me.lbl_ch7h.Name = "lbl_ch7h"
@@ -899,7 +899,7 @@ Partial Public Class frm_analysis1
         '
         Me.lbl_ch6.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.lbl_ch6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.lbl_ch6.Font = New System.Drawing.Font("Arial Black", 40.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl_ch6.Font = New System.Drawing.Font("Arial Black", 32.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl_ch6.ForeColor = System.Drawing.Color.PaleGreen
         Me.lbl_ch6.Location = New System.Drawing.Point(248, 232)
         Me.lbl_ch6.Name = "lbl_ch6"
@@ -912,7 +912,7 @@ Partial Public Class frm_analysis1
         '
         Me.lbl_ch6h.BackColor = System.Drawing.Color.LightSteelBlue
         Me.lbl_ch6h.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.lbl_ch6h.Font = New System.Drawing.Font("Arial Black", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl_ch6h.Font = New System.Drawing.Font("Arial Black", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl_ch6h.ForeColor = System.Drawing.SystemColors.HotTrack
         Me.lbl_ch6h.Location = New System.Drawing.Point(240, 208)
         Me.lbl_ch6h.Name = "lbl_ch6h"
@@ -925,7 +925,7 @@ Partial Public Class frm_analysis1
         '
         Me.lbl_ch5.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.lbl_ch5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.lbl_ch5.Font = New System.Drawing.Font("Arial Black", 40.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl_ch5.Font = New System.Drawing.Font("Arial Black", 32.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl_ch5.ForeColor = System.Drawing.Color.PaleGreen
         Me.lbl_ch5.Location = New System.Drawing.Point(24, 232)
         Me.lbl_ch5.Name = "lbl_ch5"
@@ -938,7 +938,7 @@ Partial Public Class frm_analysis1
         '
         Me.lbl_ch5h.BackColor = System.Drawing.Color.LightSteelBlue
         Me.lbl_ch5h.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.lbl_ch5h.Font = New System.Drawing.Font("Arial Black", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl_ch5h.Font = New System.Drawing.Font("Arial Black", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl_ch5h.ForeColor = System.Drawing.SystemColors.HotTrack
         Me.lbl_ch5h.Location = New System.Drawing.Point(16, 208)
         Me.lbl_ch5h.Name = "lbl_ch5h"
@@ -951,7 +951,7 @@ Partial Public Class frm_analysis1
         '
         Me.lbl_ch4.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.lbl_ch4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.lbl_ch4.Font = New System.Drawing.Font("Arial Black", 40.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl_ch4.Font = New System.Drawing.Font("Arial Black", 32.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl_ch4.ForeColor = System.Drawing.Color.PaleGreen
         Me.lbl_ch4.Location = New System.Drawing.Point(248, 128)
         Me.lbl_ch4.Name = "lbl_ch4"
@@ -964,7 +964,7 @@ Partial Public Class frm_analysis1
         '
         Me.lbl_ch4h.BackColor = System.Drawing.Color.LightSteelBlue
         Me.lbl_ch4h.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.lbl_ch4h.Font = New System.Drawing.Font("Arial Black", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl_ch4h.Font = New System.Drawing.Font("Arial Black", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl_ch4h.ForeColor = System.Drawing.SystemColors.HotTrack
         Me.lbl_ch4h.Location = New System.Drawing.Point(240, 104)
         Me.lbl_ch4h.Name = "lbl_ch4h"
@@ -977,7 +977,7 @@ Partial Public Class frm_analysis1
         '
         Me.lbl_ch3.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.lbl_ch3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.lbl_ch3.Font = New System.Drawing.Font("Arial Black", 40.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl_ch3.Font = New System.Drawing.Font("Arial Black", 32.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl_ch3.ForeColor = System.Drawing.Color.PaleGreen
         Me.lbl_ch3.Location = New System.Drawing.Point(24, 128)
         Me.lbl_ch3.Name = "lbl_ch3"
@@ -990,7 +990,7 @@ Partial Public Class frm_analysis1
         '
         Me.lbl_ch3h.BackColor = System.Drawing.Color.LightSteelBlue
         Me.lbl_ch3h.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.lbl_ch3h.Font = New System.Drawing.Font("Arial Black", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl_ch3h.Font = New System.Drawing.Font("Arial Black", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl_ch3h.ForeColor = System.Drawing.SystemColors.HotTrack
         Me.lbl_ch3h.Location = New System.Drawing.Point(16, 104)
         Me.lbl_ch3h.Name = "lbl_ch3h"
@@ -1003,7 +1003,7 @@ Partial Public Class frm_analysis1
         '
         Me.lbl_ch1.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.lbl_ch1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.lbl_ch1.Font = New System.Drawing.Font("Arial Black", 40.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl_ch1.Font = New System.Drawing.Font("Arial Black", 32.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl_ch1.ForeColor = System.Drawing.Color.PaleGreen
         Me.lbl_ch1.Location = New System.Drawing.Point(24, 32)
         Me.lbl_ch1.Name = "lbl_ch1"
@@ -1016,7 +1016,7 @@ Partial Public Class frm_analysis1
         '
         Me.lbl_ch2.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.lbl_ch2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.lbl_ch2.Font = New System.Drawing.Font("Arial Black", 40.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl_ch2.Font = New System.Drawing.Font("Arial Black", 32.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl_ch2.ForeColor = System.Drawing.Color.PaleGreen
         Me.lbl_ch2.Location = New System.Drawing.Point(248, 32)
         Me.lbl_ch2.Name = "lbl_ch2"
@@ -1029,7 +1029,7 @@ Partial Public Class frm_analysis1
         '
         Me.lbl_ch2h.BackColor = System.Drawing.Color.LightSteelBlue
         Me.lbl_ch2h.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.lbl_ch2h.Font = New System.Drawing.Font("Arial Black", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl_ch2h.Font = New System.Drawing.Font("Arial Black", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl_ch2h.ForeColor = System.Drawing.SystemColors.HotTrack
         Me.lbl_ch2h.Location = New System.Drawing.Point(240, 8)
         Me.lbl_ch2h.Name = "lbl_ch2h"
@@ -1118,7 +1118,7 @@ Partial Public Class frm_analysis1
         '
         Me.lbl_ch1h.BackColor = System.Drawing.Color.LightSteelBlue
         Me.lbl_ch1h.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.lbl_ch1h.Font = New System.Drawing.Font("Arial Black", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl_ch1h.Font = New System.Drawing.Font("Arial Black", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbl_ch1h.ForeColor = System.Drawing.SystemColors.HotTrack
         Me.lbl_ch1h.Location = New System.Drawing.Point(16, 8)
         Me.lbl_ch1h.Name = "lbl_ch1h"

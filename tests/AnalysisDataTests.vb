@@ -191,6 +191,10 @@ Public Class AnalysisDataTests
         form_analysis1.do_digital()
         form_analysis1.do_nextblock()
         Assert.Equal(CStr(file_meandata(0, 1)), form_analysis1.lbl_ch1.Text)
+        ' Mono draws no line of a label's text that its box can't hold in full.
+        For Each l In {form_analysis1.lbl_ch1, form_analysis1.lbl_ch1h, form_analysis1.lbl_ch8, form_analysis1.lbl_ch8h}
+            Assert.True(l.Font.Height <= l.ClientSize.Height, l.Name)
+        Next
         form_analysis1.do_prevblock()
         Assert.Equal(CStr(file_meandata(0, 0)), form_analysis1.lbl_ch1.Text)
         form_analysis1.do_replaymodeset()
