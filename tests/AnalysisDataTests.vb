@@ -173,7 +173,8 @@ Public Class AnalysisDataTests
         For x As Integer = 140 To 250
             For y As Integer = 20 To 200
                 Dim p As Color = img.GetPixel(x, y)
-                If p.R = &H80 AndAlso p.G = 0 AndAlso p.B = &H80 Then rows.Add(y)
+                ' Purple (&H800080), also where smoothing blends it with the white plot area.
+                If p.R - p.G > 30 AndAlso p.B - p.G > 30 Then rows.Add(y)
             Next
         Next
         Assert.True(rows.Count > 50, "no line drawn")

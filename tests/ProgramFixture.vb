@@ -1,6 +1,6 @@
 ''' <summary>
-''' Starts the program once, as its start screen does (do_initialise), in a fresh working folder,
-''' so every test class sees the program after start-up.
+''' Starts the program once, as its start screen's timer_init does (do_initdone, which runs
+''' do_initialise), in a fresh working folder, so every test class sees the program after start-up.
 ''' </summary>
 Public MustInherit Class ProgramFixture
     Private Shared started As Boolean
@@ -11,7 +11,7 @@ Public MustInherit Class ProgramFixture
         Dim work As String = Path.Combine(Path.GetTempPath(), "valsafen-tests-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(work)
         Directory.SetCurrentDirectory(work)
-        valsafen.do_initialise()
+        valsafen.form_start.do_initdone()
     End Sub
 
     ''' <summary>Raises a control's event as the user's action would, so the form's own handler runs.</summary>
