@@ -491,7 +491,7 @@ Public Class frm_configure1
         Call do_procname()
 
         ' The name goes straight into the path and must be a valid file name; the text box limits
-        ' it to 16 characters. For example, PROCEDURE1 gives C:\VALSAFEN\DATA\PROCEDURE1.amvstd.
+        ' it to 16 characters. For example, PROCEDURE1 gives C:/VALSAFEN/DATA/PROCEDURE1.amvstd.
         fname = "C:/VALSAFEN/DATA/" & procedure_name & ".amvstd"
         finf = "C:/VALSAFEN/DATA/" & procedure_name & ".amvinf"
         ftrans10 = "C:/VALSAFEN/DATA/" & procedure_name & ".amvtr10"
@@ -1786,11 +1786,10 @@ Public Class frm_configure1
         Dim a As FileStream
         Dim r As BinaryReader
 
-        Dim fname1, x1 As String
+        Dim x1 As String
         Dim xx As Integer
         Dim residual_str As String
         Dim temp5 As Int64
-        Dim temp_single As Single
 
         Dim fname As String = "C:/VALSAFEN/VALSAFEN.CFG"
 
