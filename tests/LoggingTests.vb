@@ -10,7 +10,7 @@ Public Class LoggingTests
     Inherits ProgramFixture
 
     Private Shared ReadOnly Saved As String() = {"log_chan1", "log_chan2", "log_chan3", "log_chan4", "log_chan5",
-        "log_chan6", "log_chan7", "log_chan8", "num_chans", "block_size", "save_option", "process_pulsed",
+        "log_chan6", "log_chan7", "log_chan8", "num_chans", "srate_freq", "block_size", "save_option", "process_pulsed",
         "process_ac", "trig_chan", "trig_lev1", "trig_lev2", "trig_delay", "blk_interval", "procedure_name",
         "offset_ch1", "offset_ch2", "offset_ch3", "no_hardware", "ad_bufr", "hi_factor", "weld_length", "alarms_on", "chan_alarm1min", "chan_alarm1max", "chan_alarm2min", "chan_alarm2max"}
     Private ReadOnly before As New Dictionary(Of String, Object)
@@ -32,7 +32,7 @@ Public Class LoggingTests
         valsafen.log_chan1 = True : valsafen.log_chan2 = True : valsafen.log_chan3 = True
         valsafen.log_chan4 = False : valsafen.log_chan5 = False : valsafen.log_chan6 = False
         valsafen.log_chan7 = False : valsafen.log_chan8 = False
-        valsafen.num_chans = 3 : valsafen.block_size = 1024 : valsafen.save_option = 1
+        valsafen.num_chans = 3 : valsafen.srate_freq = 20000 : valsafen.block_size = 1024 : valsafen.save_option = 1
         valsafen.process_pulsed = 0 : valsafen.process_ac = 0 : valsafen.trig_chan = 10
         valsafen.trig_lev1 = 5 : valsafen.trig_lev2 = 20 : valsafen.trig_delay = 0 : valsafen.blk_interval = 0
         valsafen.procedure_name = name
