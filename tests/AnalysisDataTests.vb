@@ -103,31 +103,6 @@ Public Class AnalysisDataTests
         Return names
     End Function
 
-    ''' <summary>
-    ''' Like AnswerMsgBox, for a call that opens several message boxes in turn: answers each with
-    ''' the next answer and gives back their texts.
-    ''' </summary>
-    Private Shared Function AnswerInTurn(ParamArray answers As DialogResult()) As List(Of String)
-        Dim seen As New List(Of String)
-        Dim last As Form = Nothing
-        Dim t As New Timer With {.Interval = 50}
-        AddHandler t.Tick,
-            Sub()
-                For Each f As Form In Application.OpenForms
-                    If f.Modal AndAlso TypeOf f IsNot frm_keybd AndAlso f IsNot last Then
-                        last = f
-                        Dim message = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                        seen.Add(If(message Is Nothing, f.Text, CStr(message.GetValue(f))))
-                        f.DialogResult = answers(seen.Count - 1)
-                        If seen.Count = answers.Length Then t.Stop()
-                        Exit For
-                    End If
-                Next
-            End Sub
-        t.Start()
-        Return seen
-    End Function
-
     ''' <summary>Runs an export of the data export screen, answering Yes to its question.</summary>
     Private Shared Function Export(ByVal run As Action, ByVal suffix As String) As String
         Dim path As String = Data & file_procedurename & suffix

@@ -33,21 +33,32 @@ Public MustInherit Class ProgramFixture
     ''' text once it has been answered (read it after the call that opened the box).
     ''' </summary>
     Protected Shared Function AnswerMsgBox(ByVal answer As DialogResult) As Func(Of String)
-        Dim seen As String = Nothing
+        Dim seen = AnswerInTurn(answer)
+        Return Function() If(seen.Count > 0, seen(0), Nothing)
+    End Function
+
+    ''' <summary>
+    ''' Like AnswerMsgBox, for a call that opens several message boxes in turn: answers each with
+    ''' the next answer and gives back their texts.
+    ''' </summary>
+    Protected Shared Function AnswerInTurn(ParamArray answers As DialogResult()) As List(Of String)
+        Dim seen As New List(Of String)
+        Dim last As Form = Nothing
         Dim t As New Timer With {.Interval = 50}
         AddHandler t.Tick,
             Sub()
                 For Each f As Form In Application.OpenForms
-                    If f.Modal AndAlso TypeOf f IsNot frm_keybd Then
-                        t.Stop()
+                    If f.Modal AndAlso TypeOf f IsNot frm_keybd AndAlso f IsNot last Then
+                        last = f
                         Dim message = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                        seen = If(message Is Nothing, f.Text, CStr(message.GetValue(f)))
-                        f.DialogResult = answer
+                        seen.Add(If(message Is Nothing, f.Text, CStr(message.GetValue(f))))
+                        f.DialogResult = answers(seen.Count - 1)
+                        If seen.Count = answers.Length Then t.Stop()
                         Exit For
                     End If
                 Next
             End Sub
         t.Start()
-        Return Function() seen
+        Return seen
     End Function
 End Class
