@@ -51,14 +51,15 @@ Partial Public Class frm_analysis1
         ' ReDim without Preserve drops the previous contents. Rows for channels not logged stay at
         ' the element default. The upper bounds give 9 rows of vta + 1 entries.
         ReDim file_meanchan(8, vta)
-        ' Source offset added to every index below. yyyy + n - 1 must stay inside the file_mean*
-        ' arrays.
+        ' Source offset added to every index below: the first block of the arc shown. yyyy + n - 1
+        ' must stay inside the file_mean* arrays.
+        do_calcmeanoffset(disp_arcno)
         yyyy = mnofset
         '*00078*
         n = vta
 
-        ' Reset before do_enablebuttons, so the block buttons start from the first block.
-        disp_block = 0
+        ' Set before do_enablebuttons, so the block buttons start from the arc's first block.
+        disp_block = mnofset
         ''*00043*
         do_enablebuttons()
         ' A value outside 1 to 6 fills nothing and leaves the previous title.

@@ -191,22 +191,18 @@ Partial Public Class frm_analysis1
         lbl_blocknum.Text = "BLOCK: " & CStr(arc_block + 1) & " OF " & CStr(file_arcduration(disp_arcno - 1))
     End Sub
     ''' <summary>
-    ''' Sums the durations of arcs 1 through arcno, including arc arcno itself, then adds
-    ''' disp_block. With durations {10, 20, 30}, arcno 2 and disp_block 3, this gives 10 + 20 + 3 =
-    ''' 33. For arcno 1 or less, only disp_block is used.
+    ''' Sets mnofset to the first block of arc arcno: the sum of the durations of arcs 1 to arcno - 1.
+    ''' With durations {10, 20, 30} and arcno 3, this gives 10 + 20 = 30. For arcno 1 or less it is 0.
     ''' </summary>
     Public Sub do_calcmeanoffset(ByVal arcno As Integer)
-        Dim mnofset As Integer
         mnofset = 0
         If arcno > 1 Then
-            For i = 1 To arcno
+            For i = 1 To arcno - 1
                 mnofset = mnofset + file_arcduration(i - 1)
             Next
         Else
             mnofset = 0
         End If
-
-        mnofset = mnofset + disp_block
     End Sub
     ''' <summary>
     ''' Finds the arc i and in-arc block j, both from 0, at which the running block count reaches

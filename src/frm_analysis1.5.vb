@@ -25,11 +25,12 @@ Partial Public Class frm_analysis1
         ReDim file_meanchan(8, arcsamples)
         ' mnofset is the index in file_meandata of this arc's first sample; samples p1 to p1 +
         ' dsets - 1 are copied to index 0 onward.
+        do_calcmeanoffset(disp_arcno)
         p1 = mnofset
 
 
         dsets = arcsamples
-        disp_block = 0
+        disp_block = mnofset
         do_enablebuttons()
         If (file_chlog(ch) = True) Then
             For c = 0 To dsets - 1
@@ -205,11 +206,12 @@ Partial Public Class frm_analysis1
         End If
         ' Sizing uses arcno, but the titles and do_filetgraphs use disp_arcno.
         ReDim file_meanchan(8, arcsamples)
+        do_calcmeanoffset(arcno)
         p1 = mnofset
 
 
         dsets = arcsamples
-        disp_block = 0
+        disp_block = mnofset
         do_enablebuttons()
         ' 1. Read all the data to be averaged into array
 

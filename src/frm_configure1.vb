@@ -1793,9 +1793,10 @@ Public Class frm_configure1
 
         Dim fname As String = "C:/VALSAFEN/VALSAFEN.CFG"
 
-        ' With no defaults file nothing changes and none of the forms are refreshed.
+        ' With no defaults file nothing is read and none of the forms are refreshed; the process
+        ' buttons apply their own defaults from then on.
         If Not File.Exists(fname) Then
-
+            default_load = 0
             Exit Sub
 
         End If
@@ -2233,6 +2234,15 @@ Public Class frm_configure1
         form_configchans.txt_chan6.Text = chan_name6
         form_configchans.txt_chan7.Text = chan_name7
         form_configchans.txt_chan8.Text = chan_name8
+
+        form_main.lbl_ch1h.Text = chan_name1
+        form_main.lbl_ch2h.Text = chan_name2
+        form_main.lbl_ch3h.Text = chan_name3
+        form_main.lbl_ch4h.Text = chan_name4
+        form_main.lbl_ch5h.Text = chan_name5
+        form_main.lbl_ch6h.Text = chan_name6
+        form_main.lbl_ch7h.Text = chan_name7
+        form_main.lbl_ch8h.Text = chan_name8
 
         form_configchans.txt_gain1.Text = CStr(gain_ch1)
         form_configchans.txt_gain2.Text = CStr(gain_ch2)

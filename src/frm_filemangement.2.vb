@@ -448,6 +448,7 @@ Partial Public Class frm_filemangement
         Me.cmd_setbackupdrive.Size = New System.Drawing.Size(120, 32)
         Me.cmd_setbackupdrive.TabIndex = 34
         Me.cmd_setbackupdrive.Text = "SELECT BACK UP DRIVE: D:"
+        Me.cmd_setbackupdrive.Visible = False
         '
         'cmd_viewbackupdrv
         '

@@ -8,6 +8,10 @@ Partial Public Class frm_fileprocsummary
     ''' channel 1 or 5, 26 holds channel 2 or 6, and so on.
     ''' </summary>
     Sub display_chans58arc()
+        lbl_hdrch15.Text = file_chname5
+        lbl_hdrch26.Text = file_chname6
+        lbl_hdrch37.Text = file_chname7
+        lbl_hdrch48.Text = file_chname8
         ' CLng(x * 10) / 10 rounds to one decimal place, e.g. 3.456 gives 34.56, then 35, then
         ' 3.5. Slot 2 rounds to a whole number and slot 3 to two decimals. CLng rounds halves to
         ' even and throws OverflowException when the scaled value leaves the Long range.
@@ -42,6 +46,10 @@ Partial Public Class frm_fileprocsummary
     ''' Same layout and rounding as display_chans58arc, using channel indices 0-3.
     ''' </summary>
     Sub display_chans14arc()
+        lbl_hdrch15.Text = file_chname1
+        lbl_hdrch26.Text = file_chname2
+        lbl_hdrch37.Text = file_chname3
+        lbl_hdrch48.Text = file_chname4
         lbl_avg15.Text = CLng(file_meanarc(0, disp_arc) * 10) / 10
         lbl_avg26.Text = CLng(file_meanarc(1, disp_arc))
         lbl_avg37.Text = CLng(file_meanarc(2, disp_arc) * 100) / 100

@@ -235,6 +235,7 @@ Partial Public Class frm_status
 
     Sub do_pulsedchs5to8()
         If summary_view = 0 Then
+            lbl_arcduration2.Text = arc_duration(summary_arcno)
             ' dispch14 = -1 means channels 1-4 are showing, so this branch switches to 5-8. The
             ' button then names the other set.
             If dispch14 = -1 Then

@@ -157,6 +157,7 @@ Public Class AnalysisDataTests
         Assert.InRange(rows.Average(), expected - 6, expected + 6)
         form_analysis1.do_nextarc()
         Assert.Equal("PLOT FOR ARC AVERAGES - ARC: 2", form_analysis1.lbl_graphtitle.Text)
+        Assert.Equal(file_meandata(0, file_arcduration(0)), file_meanchan(0, 0))
         form_analysis1.do_digital()
         form_analysis1.Hide()
     End Sub
@@ -181,6 +182,25 @@ Public Class AnalysisDataTests
         Assert.Equal("2 OF 2", form_analysis1.lbl_arcno.Text)
         Assert.Equal("MANUAL", form_analysis1.cmd_replaymode.Text)
         form_analysis1.do_digital()
+    End Sub
+
+    <Fact>
+    Public Sub ArcStepsShowThatArcsOwnBlocks()
+        LoadProcedure("ANPULSE")
+        form_analysis1.Show()
+        form_analysis1.do_digital()
+        ' The view options fall back to the chosen view after 5 s; till then the arc buttons wait.
+        Fire(form_analysis1, "timer_restoreoption_Tick")
+        Dim second As Integer = file_arcduration(0) + 1
+        Assert.NotEqual(file_meandata(0, 1), file_meandata(0, second))
+        form_analysis1.do_nextarc()
+        form_analysis1.do_nextblock()
+        Assert.Equal(CStr(file_meandata(0, second)), form_analysis1.lbl_ch1.Text)
+        Assert.Equal("BLOCK: 2 OF " & file_arcduration(1), form_analysis1.lbl_blocknum.Text)
+        form_analysis1.do_prevarc()
+        form_analysis1.do_nextblock()
+        Assert.Equal(CStr(file_meandata(0, 1)), form_analysis1.lbl_ch1.Text)
+        form_analysis1.Hide()
     End Sub
 
     <Fact>
@@ -250,7 +270,6 @@ Public Class AnalysisDataTests
         Assert.Equal("STANDARD", form_filemanagement.txt_savemode.Text)
         Assert.Equal(form_configure.cmd_weldproc4.Text, form_filemanagement.txt_weldproc.Text)
         Assert.NotEqual("", form_filemanagement.txt_datecomp.Text)
-        Assert.True(form_filemanagement.cmd_setbackupdrive.Visible)
         AnswerMsgBox(DialogResult.Yes)
         form_filemanagement.do_loaddata()
         Assert.True(form_fileprocsummary.Visible)
@@ -347,9 +366,11 @@ Public Class AnalysisDataTests
         Assert.True(s.group_pulsedata.Visible)
         s.do_dispch14()
         Assert.Equal(CStr(CLng(file_meanarc(4, 1) * 10) / 10), s.lbl_avg15.Text)
+        Assert.Equal(file_chname5, s.lbl_hdrch15.Text)
         Fire(s, "cmd_prevarc_Click")
         Assert.Equal("ARC: 1", s.lbl_arcno.Text)
         Assert.Equal(CStr(CLng(file_meanarcpklev(0, 0) * 10) / 10), s.lbl_pklev15.Text)
+        Assert.Equal(file_chname1, s.lbl_hdrch15.Text)
         Fire(s, "cmd_indview_Click")
         Fire(s, "cmd_returntolog_Click")
         Assert.False(s.Visible)

@@ -12,7 +12,7 @@ Public Class LoggingTests
     Private Shared ReadOnly Saved As String() = {"log_chan1", "log_chan2", "log_chan3", "log_chan4", "log_chan5",
         "log_chan6", "log_chan7", "log_chan8", "num_chans", "srate_freq", "block_size", "save_option", "process_pulsed",
         "process_ac", "trig_chan", "trig_lev1", "trig_lev2", "trig_delay", "blk_interval", "procedure_name",
-        "offset_ch1", "offset_ch2", "offset_ch3", "no_hardware", "ad_bufr", "hi_factor", "weld_length", "alarms_on", "chan_alarm1min", "chan_alarm1max", "chan_alarm2min", "chan_alarm2max"}
+        "offset_ch1", "offset_ch2", "offset_ch3", "no_hardware", "proc_done", "ad_bufr", "hi_factor", "weld_length", "alarms_on", "chan_alarm1min", "chan_alarm1max", "chan_alarm2min", "chan_alarm2max"}
     Private ReadOnly before As New Dictionary(Of String, Object)
     Private ReadOnly m As frm_main = valsafen.form_main
     Private mainShown As Boolean
@@ -223,7 +223,10 @@ Public Class LoggingTests
         End Try
     End Sub
 
-    ''' <summary>Job 5: with the card fitted, set-up, start, ADUNREAD and conversion of the samples.</summary>
+    ''' <summary>
+    ''' Job 5: with the card fitted, set-up, start, ADUNREAD and conversion of the samples; then the
+    ''' welder's bursts start and end arcs in the main loop, and PROCEDURE saves them.
+    ''' </summary>
     <Fact>
     Public Sub CardPathConvertsTheStandInSamples()
         Quiet("LOGCARD")
@@ -243,6 +246,19 @@ Public Class LoggingTests
             m.do_updatedigital()
             Assert.Equal(CStr(CLng(valsafen.mean_chan(1) * 10) / 10), m.lbl_ch1.Text)
             Assert.InRange(valsafen.mean_chan(1), 39.0F, 42.0F)
+            For n = 1 To 30
+                m.do_main_loop()
+                m.timer_mainloop.Enabled = False
+                If valsafen.arc_count = 2 And frm_main.triggered = 0 Then Exit For
+            Next
+            Assert.Equal({"ARC COUNT :2", "0"}, {m.lbl_arccount.Text, CStr(frm_main.triggered)})
+            AnswerMsgBox(DialogResult.Yes)
+            Press(m.cmd_procdone)
+            valsafen.form_procdone.do_weldlength()
+            Using r As New BinaryReader(File.OpenRead(DataFile(".amvstd")))
+                r.BaseStream.Position = FileLen(DataFile(".amvinf"))
+                Assert.Equal({2L, valsafen.sec_count}, {CLng(r.ReadInt32()), r.ReadInt64()})
+            End Using
         Finally
             Environment.SetEnvironmentVariable("EDRE_SERIAL", Nothing)
             m.do_formload()
@@ -333,6 +349,9 @@ Public Class LoggingTests
             Assert.Equal(valsafen.chan_name5, s.lbl_hdrch15.Text)
             Press(s.cmd_chs5to8)
             Assert.Equal(valsafen.chan_name1, s.lbl_hdrch15.Text)
+            Assert.Equal("2", s.lbl_arcduration2.Text)
+            Press(s.cmd_prevarcno)
+            Assert.Equal({"1", "1"}, {s.lbl_arcno.Text, s.lbl_arcduration2.Text})
         Finally
             Restore()
         End Try

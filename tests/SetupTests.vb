@@ -52,6 +52,24 @@ Public Class SetupTests
         End Try
     End Sub
 
+    ''' <summary>Job 6: started with no saved setup, as on a fresh install, a process button applies its defaults.</summary>
+    <Fact>
+    Public Sub ProcessButtonAppliesItsDefaultsWithNoSavedSetup()
+        Dim restore = KeepState()
+        Dim f = valsafen.form_configure
+        Try
+            File.Delete(ConfigFile)
+            valsafen.default_load = True
+            f.do_loaddefaultconfig()
+            valsafen.proc_editmode = -1
+            valsafen.log_chan3 = True
+            Press(f.cmd_weldproc6)
+            Assert.False(valsafen.log_chan3)
+        Finally
+            PutBack(restore)
+        End Try
+    End Sub
+
     ''' <summary>Job 6: the disk-space check reads the free space of the data drive.</summary>
     <Fact>
     Public Sub DiskSpaceCheckPassesOnlyWithRoomOnTheDataDrive()

@@ -310,6 +310,26 @@ Public Class StartScreenKeyboardTests
     End Sub
 
     <Fact>
+    Public Sub SavedChannelNamesHeadTheMainScreenAfterARestart()
+        Dim m = valsafen.form_main
+        Dim oldName = valsafen.chan_name5, oldHeading = m.lbl_ch5h.Text
+        Dim before = If(File.Exists(Cfg), File.ReadAllBytes(Cfg), Nothing)
+        Try
+            valsafen.chan_name5 = "GAS FLOW"
+            AnswerMsgBox(DialogResult.Yes)
+            Fire(valsafen.form_configure, "cmd_savesetup_Click")
+            valsafen.chan_name5 = oldName
+            valsafen.form_start.do_initdone()
+            Assert.Equal("GAS FLOW", m.lbl_ch5h.Text)
+        Finally
+            If before Is Nothing Then File.Delete(Cfg) Else File.WriteAllBytes(Cfg, before)
+            valsafen.chan_name5 = oldName
+            valsafen.form_configchans.txt_chan5.Text = oldName
+            m.lbl_ch5h.Text = oldHeading
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ReturnIsBlockedWhileTheKeyboardIsOpenAndTappingABoxClosesIt()
         Dim f = valsafen.form_configchans
         Dim k = valsafen.form_keybd
