@@ -125,6 +125,8 @@ Partial Public Class frm_analysis1
                 Next chan_cnt
                 lbl_graphtitle.Text = "PLOT FOR BKGND TIME - ARC: " & disp_arcno
         End Select
+        ' The readouts show the arc's first block.
+        do_dispblkavgsdig()
     End Sub
     ''' <summary>
     ''' Replays block averages from disp_block, one block per 300 ms. It runs forward or backward by

@@ -194,6 +194,7 @@ Public Class AnalysisDataTests
         Dim second As Integer = file_arcduration(0) + 1
         Assert.NotEqual(file_meandata(0, 1), file_meandata(0, second))
         form_analysis1.do_nextarc()
+        Assert.Equal(CStr(file_meandata(0, second - 1)), form_analysis1.lbl_ch1.Text)
         form_analysis1.do_nextblock()
         Assert.Equal(CStr(file_meandata(0, second)), form_analysis1.lbl_ch1.Text)
         Assert.Equal("BLOCK: 2 OF " & file_arcduration(1), form_analysis1.lbl_blocknum.Text)
