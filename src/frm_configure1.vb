@@ -174,7 +174,17 @@ Public Class frm_configure1
         allfailures_red = 0
         allfailures_orange = 0
 
-        ' The main form's channel headings take the current channel names.
+        do_showchannames()
+
+        form_main.lbl_mainheading.Text = "PELREVEX 4000 MAIN LOGGING MENU: " & procedure_name
+        form_main.lbl_graphtitle.Text = "STANDARD TRANSIENT WAVEFORMS:" & procedure_name
+
+        Application.DoEvents()
+
+    End Sub
+
+    ''' <summary>The main form's channel headings take the current channel names.</summary>
+    Public Sub do_showchannames()
         form_main.lbl_ch1h.Text = chan_name1
         form_main.lbl_ch2h.Text = chan_name2
         form_main.lbl_ch3h.Text = chan_name3
@@ -183,12 +193,6 @@ Public Class frm_configure1
         form_main.lbl_ch6h.Text = chan_name6
         form_main.lbl_ch7h.Text = chan_name7
         form_main.lbl_ch8h.Text = chan_name8
-
-        form_main.lbl_mainheading.Text = "PELREVEX 4000 MAIN LOGGING MENU: " & procedure_name
-        form_main.lbl_graphtitle.Text = "STANDARD TRANSIENT WAVEFORMS:" & procedure_name
-
-        Application.DoEvents()
-
     End Sub
 
     Private Sub cmd_advanced_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_advanced.Click
@@ -2235,14 +2239,7 @@ Public Class frm_configure1
         form_configchans.txt_chan7.Text = chan_name7
         form_configchans.txt_chan8.Text = chan_name8
 
-        form_main.lbl_ch1h.Text = chan_name1
-        form_main.lbl_ch2h.Text = chan_name2
-        form_main.lbl_ch3h.Text = chan_name3
-        form_main.lbl_ch4h.Text = chan_name4
-        form_main.lbl_ch5h.Text = chan_name5
-        form_main.lbl_ch6h.Text = chan_name6
-        form_main.lbl_ch7h.Text = chan_name7
-        form_main.lbl_ch8h.Text = chan_name8
+        do_showchannames()
 
         form_configchans.txt_gain1.Text = CStr(gain_ch1)
         form_configchans.txt_gain2.Text = CStr(gain_ch2)
