@@ -638,7 +638,6 @@ Partial Public Class frm_analysis1
             ' colouring shows as normal.
             do_clearalarmcolors()
             display_modedatadigital()
-            do_dispblkavgsdig()
         End If
 
     End Sub
