@@ -672,7 +672,7 @@ Partial Public Class frm_analysis1
                 If zoom_reqd_selected < 2 Then
                     do_plotmeangraphs(disp_arcno)
                 Else
-                    If file_chlog(zoom_reqd - 2) Then
+                    If file_chlog(zoom_reqd_selected - 2) Then
                         do_filezoomtgraph(zoom_reqd_selected - 2)
                     End If
                 End If
