@@ -42,10 +42,10 @@ Partial Public Class frm_analysis1
         lbl_graphtitle.Text = "PLOT FOR ARC AVERAGES - ARC: " & disp_arcno
 
         ' 2. Write the data into XY arrays for plotting
-        ReDim curveY(file_arcduration(disp_arcno - 1))
-        ReDim curveX(file_arcduration(disp_arcno - 1))
+        ReDim curveY(arcsamples)
+        ReDim curveX(arcsamples)
 
-        dsets = file_arcduration(disp_arcno - 1)
+        dsets = arcsamples
 
         ' Index 0 is not copied, so curveY(0) keeps its ReDim value of zero and the plotted curve
         ' starts at x = 0, y = 0.
@@ -109,25 +109,24 @@ Partial Public Class frm_analysis1
         Select Case ch
             Case 0
                 tstr = "Volts"
-                ' The zoomed chart scales from gain_chN, while the four small charts use
-                ' file_gainchN.
-                gain = gain_ch1
+                ' The zoomed chart scales from file_gainchN, as the four small charts do.
+                gain = file_gainch1
             Case 1
                 tstr = "Amps"
-                gain = gain_ch2
+                gain = file_gainch2
             Case 2
                 tstr = "m/min"
-                gain = gain_ch3
+                gain = file_gainch3
             Case 3
-                gain = gain_ch4
+                gain = file_gainch4
             Case 4
-                gain = gain_ch5
+                gain = file_gainch5
             Case 5
-                gain = gain_ch6
+                gain = file_gainch6
             Case 6
-                gain = gain_ch7
+                gain = file_gainch7
             Case 7
-                gain = gain_ch8
+                gain = file_gainch8
         End Select
 
         ' A fixed Y scale applies only to the level modes (1 to 3); the time modes 4 to 6 let the
