@@ -60,75 +60,75 @@ Partial Public Class frm_configchans
     End Sub
 
     ''' <summary>
-    ''' CSng throws if the text is empty or not a number, and it parses with the current culture's
+    ''' Empty or non-numeric text leaves the gain as it was. CSng parses with the current culture's
     ''' number format. The box is ReadOnly, so its text only changes through the on-screen keyboard.
     ''' </summary>
     Private Sub txt_gain1_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_gain1.LostFocus
-        gain_ch1 = CSng(txt_gain1.Text)
+        If IsNumeric(txt_gain1.Text) Then gain_ch1 = CSng(txt_gain1.Text)
         txt_gain1.BackColor = Color.DarkBlue
     End Sub
     Private Sub txt_gain2_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_gain2.LostFocus
-        gain_ch2 = CSng(txt_gain2.Text)
+        If IsNumeric(txt_gain2.Text) Then gain_ch2 = CSng(txt_gain2.Text)
         txt_gain2.BackColor = Color.DarkBlue
     End Sub
     Private Sub txt_gain3_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_gain3.LostFocus
-        gain_ch3 = CSng(txt_gain3.Text)
+        If IsNumeric(txt_gain3.Text) Then gain_ch3 = CSng(txt_gain3.Text)
         txt_gain3.BackColor = Color.DarkBlue
     End Sub
     Private Sub txt_gain4_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_gain4.LostFocus
-        gain_ch4 = CSng(txt_gain4.Text)
+        If IsNumeric(txt_gain4.Text) Then gain_ch4 = CSng(txt_gain4.Text)
         txt_gain4.BackColor = Color.DarkBlue
     End Sub
     Private Sub txt_gain5_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_gain5.LostFocus
-        gain_ch5 = CSng(txt_gain5.Text)
+        If IsNumeric(txt_gain5.Text) Then gain_ch5 = CSng(txt_gain5.Text)
         txt_gain5.BackColor = Color.DarkBlue
     End Sub
     Private Sub txt_gain6_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_gain6.LostFocus
-        gain_ch6 = CSng(txt_gain6.Text)
+        If IsNumeric(txt_gain6.Text) Then gain_ch6 = CSng(txt_gain6.Text)
         txt_gain6.BackColor = Color.DarkBlue
     End Sub
     Private Sub txt_gain7_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_gain7.LostFocus
-        gain_ch7 = CSng(txt_gain7.Text)
+        If IsNumeric(txt_gain7.Text) Then gain_ch7 = CSng(txt_gain7.Text)
         txt_gain7.BackColor = Color.DarkBlue
     End Sub
     Private Sub txt_gain8_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_gain8.LostFocus
-        gain_ch8 = CSng(txt_gain8.Text)
+        If IsNumeric(txt_gain8.Text) Then gain_ch8 = CSng(txt_gain8.Text)
         txt_gain8.BackColor = Color.DarkBlue
     End Sub
 
     ''' <summary>
-    ''' Offsets follow the same rules as the gains. CSng throws on empty or non-numeric text.
+    ''' Offsets follow the same rules as the gains.
     ''' </summary>
     Private Sub txt_offset1_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_offset1.LostFocus
-        offset_ch1 = CSng(txt_offset1.Text)
+        If IsNumeric(txt_offset1.Text) Then offset_ch1 = CSng(txt_offset1.Text)
         txt_offset1.BackColor = Color.DarkBlue
     End Sub
     Private Sub txt_offset2_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_offset2.LostFocus
-        offset_ch2 = CSng(txt_offset2.Text)
+        If IsNumeric(txt_offset2.Text) Then offset_ch2 = CSng(txt_offset2.Text)
         txt_offset2.BackColor = Color.DarkBlue
     End Sub
     Private Sub txt_offset3_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_offset3.LostFocus
-        offset_ch3 = CSng(txt_offset3.Text)
+        If IsNumeric(txt_offset3.Text) Then offset_ch3 = CSng(txt_offset3.Text)
         txt_offset3.BackColor = Color.DarkBlue
     End Sub
     Private Sub txt_offset4_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_offset4.LostFocus
-        offset_ch4 = CSng(txt_offset4.Text)
+        If IsNumeric(txt_offset4.Text) Then offset_ch4 = CSng(txt_offset4.Text)
         txt_offset4.BackColor = Color.DarkBlue
     End Sub
     Private Sub txt_offset5_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_offset5.LostFocus
-        offset_ch5 = CSng(txt_offset5.Text)
+        If IsNumeric(txt_offset5.Text) Then offset_ch5 = CSng(txt_offset5.Text)
         txt_offset5.BackColor = Color.DarkBlue
     End Sub
     Private Sub txt_offset6_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_offset6.LostFocus
-        offset_ch6 = CSng(txt_offset6.Text)
+        If IsNumeric(txt_offset6.Text) Then offset_ch6 = CSng(txt_offset6.Text)
         txt_offset6.BackColor = Color.DarkBlue
     End Sub
     Private Sub txt_offset7_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_offset7.LostFocus
-        offset_ch7 = CSng(txt_offset7.Text)
+        If IsNumeric(txt_offset7.Text) Then offset_ch7 = CSng(txt_offset7.Text)
         txt_offset7.BackColor = Color.DarkBlue
     End Sub
     Private Sub txt_offset8_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_offset8.LostFocus
-        offset_ch8 = CSng(txt_offset8.Text)
+        If IsNumeric(txt_offset8.Text) Then offset_ch8 = CSng(txt_offset8.Text)
         txt_offset8.BackColor = Color.DarkBlue
     End Sub
 
