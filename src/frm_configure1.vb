@@ -468,7 +468,7 @@ Public Class frm_configure1
     Public Sub do_procname()
 
 
-        If procedure_name = "" Then
+        If txt_procname.Text = "" Then
 
             procedure_name = "PROCEDURE1"
             txt_procname.Text = "PROCEDURE1"
@@ -1808,6 +1808,8 @@ Public Class frm_configure1
         a = New FileStream(fname, FileMode.Open)
         r = New BinaryReader(a)
 
+        Try
+
         ' x1, temp5 and the residual_str reads only step past fields that are not used
         ' here. Removing any of them shifts every later field.
         x1 = r.ReadString()
@@ -1897,8 +1899,10 @@ Public Class frm_configure1
         ' channels.
         num_chans = r.ReadInt32()
 
-        r.Close()
-        a.Close()
+        Finally
+            r.Close()
+            a.Close()
+        End Try
 
         Call do_updateconfig()
 
@@ -2294,8 +2298,6 @@ Public Class frm_configure1
 
             cmd_keybd.Text = "HIDE KEYBOARD"
 
-            txtbox_curspos = Len(inpstr)
-
             group_channels.Enabled = False
             do_wprocenable(False)
 
@@ -2340,6 +2342,8 @@ Public Class frm_configure1
                     txt_data4.Focus()
 
             End Select
+
+            txtbox_curspos = Len(inpstr)
         End If
 
     End Sub
