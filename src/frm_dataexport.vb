@@ -436,6 +436,10 @@ Partial Public Class frm_dataexport
 				MyFile.WriteLine(t_data)
 				MyFile.WriteLine()
 				For i = 0 To file_arcduration(t_arc) - 1
+					' Guard on the running block index. Once it reaches file_seccount, the message
+					' shows the block, arc and row, the partly written file is closed, and the
+					' export stops without a success message.
+					If t_block >= file_seccount Then lbl_message.Text = "ERROR 109: BLK=" & t_block & " a=" & t_arc & " b=" & i : MyFile.Close() : Exit Sub
 					t_linedata = i + 1
 					For c = 0 To 7
 						If file_chlog(c) = True Then
@@ -450,10 +454,6 @@ Partial Public Class frm_dataexport
 					Next c
 					MyFile.WriteLine(t_linedata)
 					t_block = t_block + 1
-					' Guard on the running block index. Once it passes file_seccount, the message
-					' shows the block, arc and row, the partly written file is closed, and the
-					' export stops without a success message.
-					If t_block > file_seccount Then lbl_message.Text = "ERROR 109: BLK=" & t_block & " a=" & t_arc & " b=" & i : MyFile.Close() : Exit Sub
 				Next i
 				MyFile.WriteLine()
 				t_linedata = "ARC AVG:"
@@ -701,6 +701,7 @@ Partial Public Class frm_dataexport
 				MyFile.WriteLine(t_data)
 				MyFile.WriteLine()
 				For i = 0 To file_arcduration(t_arc) - 1
+					If t_block >= file_seccount Then lbl_message.Text = "ERROR 109: BLK=" & t_block & " a=" & t_arc & " b=" & i : MyFile.Close() : Exit Sub
 					t_linedata = i + 1
 					For c = 0 To 7
 						If file_chlog(c) = True Then
@@ -713,7 +714,6 @@ Partial Public Class frm_dataexport
 					Next c
 					MyFile.WriteLine(t_linedata)
 					t_block = t_block + 1
-					If t_block > file_seccount Then lbl_message.Text = "ERROR 109: BLK=" & t_block & " a=" & t_arc & " b=" & i : MyFile.Close() : Exit Sub
 				Next i
 				MyFile.WriteLine()
 				t_linedata = "ARC AVG:"
@@ -771,7 +771,7 @@ Partial Public Class frm_dataexport
 			MyFile.WriteLine()
 			t_block = 0
 			For t_arc = 0 To file_arccount - 1
-				t_data = "PELREVEX 4000 V1.1 - PEAK DATA FOR ARC: " & (t_arc + 1) & " OF " & file_arccount & " (" & file_arcduration(t_arc) & " BLOCKS)"
+				t_data = "PELREVEX 4000 V1.1 - BKGND AMPLITUDE DATA FOR ARC: " & (t_arc + 1) & " OF " & file_arccount & " (" & file_arcduration(t_arc) & " BLOCKS)"
 				MyFile.WriteLine(t_data)
 				t_data = "ARC DURATION: " & CStr(file_arcdurationreal(t_arc)) & " s"
 				MyFile.WriteLine(t_data)
@@ -780,6 +780,7 @@ Partial Public Class frm_dataexport
 				MyFile.WriteLine(t_data)
 				MyFile.WriteLine()
 				For i = 0 To file_arcduration(t_arc) - 1
+					If t_block >= file_seccount Then lbl_message.Text = "ERROR 109: BLK=" & t_block & " a=" & t_arc & " b=" & i : MyFile.Close() : Exit Sub
 					t_linedata = i + 1
 					For c = 0 To 7
 						If file_chlog(c) = True Then
@@ -791,7 +792,6 @@ Partial Public Class frm_dataexport
 					Next c
 					MyFile.WriteLine(t_linedata)
 					t_block = t_block + 1
-					If t_block > file_seccount Then lbl_message.Text = "ERROR 109: BLK=" & t_block & " a=" & t_arc & " b=" & i : MyFile.Close() : Exit Sub
 				Next i
 				MyFile.WriteLine()
 				t_linedata = "ARC AVG:"
@@ -859,6 +859,7 @@ Partial Public Class frm_dataexport
 				MyFile.WriteLine(t_data)
 				MyFile.WriteLine()
 				For i = 0 To file_arcduration(t_arc) - 1
+					If t_block >= file_seccount Then lbl_message.Text = "ERROR 109: BLK=" & t_block & " a=" & t_arc & " b=" & i : MyFile.Close() : Exit Sub
 					t_linedata = i + 1
 					For c = 0 To 7
 						If file_chlog(c) = True Then
@@ -875,7 +876,6 @@ Partial Public Class frm_dataexport
 					Next c
 					MyFile.WriteLine(t_linedata)
 					t_block = t_block + 1
-					If t_block > file_seccount Then lbl_message.Text = "ERROR 109: BLK=" & t_block & " a=" & t_arc & " b=" & i : MyFile.Close() : Exit Sub
 				Next i
 				MyFile.WriteLine()
 				t_linedata = "ARC AVG:"
@@ -945,6 +945,7 @@ Partial Public Class frm_dataexport
 				MyFile.WriteLine(t_data)
 				MyFile.WriteLine()
 				For i = 0 To file_arcduration(t_arc) - 1
+					If t_block >= file_seccount Then lbl_message.Text = "ERROR 109: BLK=" & t_block & " a=" & t_arc & " b=" & i : MyFile.Close() : Exit Sub
 					t_linedata = i + 1
 					For c = 0 To 7
 						If file_chlog(c) = True Then
@@ -957,7 +958,6 @@ Partial Public Class frm_dataexport
 					Next c
 					MyFile.WriteLine(t_linedata)
 					t_block = t_block + 1
-					If t_block > file_seccount Then lbl_message.Text = "ERROR 109: BLK=" & t_block & " a=" & t_arc & " b=" & i : MyFile.Close() : Exit Sub
 				Next i
 				MyFile.WriteLine()
 				t_linedata = "ARC AVG:"
@@ -1027,6 +1027,7 @@ Partial Public Class frm_dataexport
 				MyFile.WriteLine(t_data)
 				MyFile.WriteLine()
 				For i = 0 To file_arcduration(t_arc) - 1
+					If t_block >= file_seccount Then lbl_message.Text = "ERROR 109: BLK=" & t_block & " a=" & t_arc & " b=" & i : MyFile.Close() : Exit Sub
 					t_linedata = i + 1
 					For c = 0 To 7
 						If file_chlog(c) = True Then
@@ -1039,7 +1040,6 @@ Partial Public Class frm_dataexport
 					Next c
 					MyFile.WriteLine(t_linedata)
 					t_block = t_block + 1
-					If t_block > file_seccount Then lbl_message.Text = "ERROR 109: BLK=" & t_block & " a=" & t_arc & " b=" & i : MyFile.Close() : Exit Sub
 				Next i
 				MyFile.WriteLine()
 				t_linedata = "ARC AVG:"
