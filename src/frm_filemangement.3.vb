@@ -335,8 +335,9 @@ Partial Public Class frm_filemangement
         End If
 		
 		'open the peak data file
-        Dim aFS As New FileStream(file_name, FileMode.Open)
+        Dim aFS As New FileStream(file_name, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
         Dim binWriter As New BinaryReader(aFS)
+        Try
 
         ' Fields must be read in exactly the order and types the .amvstd header was written,
         ' because BinaryReader has no field markers. Many reads only advance the stream and are
@@ -380,8 +381,10 @@ Partial Public Class frm_filemangement
         length_of_file = binWriter.ReadInt32()
      
         ' The reader and stream are closed before any box is updated.
+        Finally
         binWriter.Close()
         aFS.Close()
+        End Try
 
         group_zcomments.Visible = False
 
