@@ -123,8 +123,9 @@ Partial Public Class frm_filemangement
             say_message("TRANSIENT DATA NOT AVAILABLE !", 30, 0)
             Exit Sub
         End If
-        tempfile_open = New System.IO.FileStream(trans_str, System.IO.FileMode.Open)
+        tempfile_open = New System.IO.FileStream(trans_str, System.IO.FileMode.Open, System.IO.FileAccess.Read, System.IO.FileShare.ReadWrite)
         file_readb = New System.IO.BinaryReader(tempfile_open)
+        Try
         head_str = RTrim(file_readb.ReadString)
         ' RTrim removes trailing padding before comparing, so a padded header still matches.
         If StrComp(head_str, "VALSAFEN RUN FILE") <> 0 Then
@@ -272,8 +273,10 @@ Partial Public Class frm_filemangement
 ' All header and size failures jump here so that the reader and stream are closed before
 ' returning.
 print_transgot:
-        file_readb.Close()
-        tempfile_open.Close()
+        Finally
+            file_readb.Close()
+            tempfile_open.Close()
+        End Try
     End Sub
     ''' <summary>
     ''' Loads the ten-section transient file using the same header layout as the main file. The file
@@ -312,8 +315,9 @@ print_transgot:
             say_message("TRANSIENT DATA NOT AVAILABLE !", 30, 0)
             Exit Sub
         End If
-        tempfile_open = New System.IO.FileStream(trans_str, System.IO.FileMode.Open)
+        tempfile_open = New System.IO.FileStream(trans_str, System.IO.FileMode.Open, System.IO.FileAccess.Read, System.IO.FileShare.ReadWrite)
         file_readb = New System.IO.BinaryReader(tempfile_open)
+        Try
         head_str = RTrim(file_readb.ReadString)
         If StrComp(head_str, "VALSAFEN RUN FILE") <> 0 Then
             say_message("FILE READ ERROR 01 - CANNOT LOAD FILE !", 30, 0)
@@ -422,7 +426,9 @@ print_transgot:
 
 ' Header failures jump here so that the reader and stream are closed.
 print_tentrans:
-        file_readb.Close()
-        tempfile_open.Close()
+        Finally
+            file_readb.Close()
+            tempfile_open.Close()
+        End Try
     End Sub
 End Class
