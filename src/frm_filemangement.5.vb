@@ -36,8 +36,9 @@ Partial Public Class frm_filemangement
 
 
 
-        Dim fs As New FileStream(filename, FileMode.Open)
+        Dim fs As New FileStream(filename, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
         Dim br As New BinaryReader(fs)
+        Try
 
         dummy_str = RTrim(br.ReadString)
 
@@ -98,7 +99,7 @@ Partial Public Class frm_filemangement
             file_trigdel = br.ReadInt32
             file_trigdelay = br.ReadSingle
 
-            Dim j As Short
+            Dim j As Integer
             For j = 0 To 7
                 file_alarmson(j) = br.ReadBoolean
                 file_alarm1min(j) = br.ReadSingle
@@ -335,9 +336,11 @@ Partial Public Class frm_filemangement
         End If
 
 
+        Finally
         ' The 01 and 02 error paths also end here, so the file is closed on those paths too.
         br.Close()
         fs.Close()
+        End Try
 
         
     End Sub
