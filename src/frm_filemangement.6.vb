@@ -19,11 +19,11 @@ Partial Public Class frm_filemangement
         ' With a single drive, the index stays where it is.
         If array_size > 1 Then
             cur_drive = cur_drive + 1
-            ' Clamps at the last index instead of wrapping. With three drives, successive clicks
-            ' give 1, 2, 2.
-            If cur_drive > (array_size - 1) Then cur_drive = array_size - 1
+            ' Wraps to the first index after the last. With three drives, successive clicks
+            ' give 1, 2, 0.
+            If cur_drive > (array_size - 1) Then cur_drive = 0
         End If
-        cmd_setbackupdrive.Text = "SELECT BACK UP DRIVD: D:"
+        cmd_setbackupdrive.Text = "SELECT BACK UP DRIVD: " & allDrives(cur_drive)
 
     End Sub
 End Class
