@@ -268,9 +268,12 @@ Partial Public Class frm_fileprocsummary
             cmd_prevarc.Visible = False
         End If
         lbl_arcno.Text = "ARC: " & disp_arc + 1
-        ' In pulse view only the pulse labels are redrawn for the new arc, restarting at channels
-        ' 1-4. Otherwise do_indviewmain redraws the main labels.
+        ' In pulse view the main labels are redrawn too and the pulse view is kept, restarting at
+        ' channels 1-4. Otherwise do_indviewmain redraws the main labels.
         If show_pulsed = -1 Then
+            Call do_indviewmain()
+            show_pulsed = 0
+            Call do_showpulsed()
             dispch14 = 0
             Call do_dispch14()
         Else
@@ -290,6 +293,9 @@ Partial Public Class frm_fileprocsummary
         End If
         lbl_arcno.Text = "ARC: " & disp_arc + 1
         If show_pulsed = -1 Then
+            Call do_indviewmain()
+            show_pulsed = 0
+            Call do_showpulsed()
             dispch14 = 0
             Call do_dispch14()
         Else
