@@ -1267,7 +1267,7 @@ Partial Public Class frm_keybd
         Me.StartPosition = CType(resources.GetObject("$this.StartPosition"), System.Windows.Forms.FormStartPosition)
         Me.Text = resources.GetString("$this.Text")
         Me.TopMost = True
-        Me.TransparencyKey = System.Drawing.Color.White
+        Me.TransparencyKey = System.Drawing.Color.Empty
         Me.ResumeLayout(False)
 
     End Sub
