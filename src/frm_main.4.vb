@@ -397,7 +397,7 @@ Partial Public Class frm_main
 
         If log_chan2 Then
             ' v1.0.75
-            For count = 0 To speccount
+            For count = 0 To (speccount - 1)
                 If onesec_buffer(1, count) > 0 Then
                     mean_chan(2) = mean_chan(2) + onesec_buffer(1, count)
                 Else
@@ -412,7 +412,7 @@ Partial Public Class frm_main
 
         If log_chan3 Then
             ' v1.0.75
-            For count = 0 To speccount
+            For count = 0 To (speccount - 1)
                 If onesec_buffer(2, count) > 0 Then
                     mean_chan(3) = mean_chan(3) + onesec_buffer(2, count)
                 Else
@@ -423,7 +423,7 @@ Partial Public Class frm_main
         End If
 
         If log_chan4 Then
-            For count = 0 To speccount
+            For count = 0 To (speccount - 1)
                 If onesec_buffer(3, count) > 0 Then
                     mean_chan(4) = mean_chan(4) + onesec_buffer(3, count)
                 Else
@@ -435,7 +435,7 @@ Partial Public Class frm_main
 
         If log_chan5 Then
             ' v1.0.75
-            For count = 0 To speccount
+            For count = 0 To (speccount - 1)
                 If onesec_buffer(4, count) > 0 Then
                     mean_chan(5) = mean_chan(5) + onesec_buffer(4, count)
                 Else
@@ -447,7 +447,7 @@ Partial Public Class frm_main
 
         If log_chan6 Then
             ' v1.0.75
-            For count = 0 To speccount
+            For count = 0 To (speccount - 1)
                 If onesec_buffer(5, count) > 0 Then
                     mean_chan(6) = mean_chan(6) + onesec_buffer(5, count)
                 Else
@@ -458,7 +458,7 @@ Partial Public Class frm_main
         End If
 
         If log_chan7 Then
-            For count = 0 To speccount
+            For count = 0 To (speccount - 1)
                 If onesec_buffer(6, count) > 0 Then
                     mean_chan(7) = mean_chan(7) + onesec_buffer(6, count)
                 Else
@@ -469,7 +469,7 @@ Partial Public Class frm_main
         End If
 
         If log_chan8 Then
-            For count = 0 To speccount
+            For count = 0 To (speccount - 1)
                 If onesec_buffer(7, count) > 0 Then
                     mean_chan(8) = mean_chan(8) + onesec_buffer(7, count)
                 Else
@@ -499,7 +499,7 @@ Partial Public Class frm_main
         End If
 
         If log_chan2 Then
-            For count = 0 To block_size
+            For count = 0 To (block_size - 1)
                 rms_chan(2) = rms_chan(2) + (onesec_buffer(1, count) * onesec_buffer(1, count))
             Next count
             rms_chan(2) = rms_chan(2) / block_size
@@ -507,7 +507,7 @@ Partial Public Class frm_main
         End If
 
         If log_chan3 Then
-            For count = 0 To block_size
+            For count = 0 To (block_size - 1)
                 rms_chan(3) = rms_chan(3) + (onesec_buffer(2, count) * onesec_buffer(2, count))
             Next count
             rms_chan(3) = rms_chan(3) / block_size
@@ -515,7 +515,7 @@ Partial Public Class frm_main
         End If
 
         If log_chan4 Then
-            For count = 0 To block_size
+            For count = 0 To (block_size - 1)
                 rms_chan(4) = rms_chan(4) + (onesec_buffer(3, count) * onesec_buffer(3, count))
             Next count
             rms_chan(4) = rms_chan(4) / block_size
@@ -523,7 +523,7 @@ Partial Public Class frm_main
         End If
 
         If log_chan5 Then
-            For count = 0 To block_size
+            For count = 0 To (block_size - 1)
                 rms_chan(5) = rms_chan(5) + (onesec_buffer(4, count) * onesec_buffer(4, count))
             Next count
             rms_chan(5) = rms_chan(5) / block_size
@@ -531,7 +531,7 @@ Partial Public Class frm_main
         End If
 
         If log_chan6 Then
-            For count = 0 To block_size
+            For count = 0 To (block_size - 1)
                 rms_chan(6) = rms_chan(6) + (onesec_buffer(5, count) * onesec_buffer(5, count))
             Next count
             rms_chan(6) = rms_chan(6) / block_size
@@ -539,7 +539,7 @@ Partial Public Class frm_main
         End If
 
         If log_chan7 Then
-            For count = 0 To block_size
+            For count = 0 To (block_size - 1)
                 rms_chan(7) = rms_chan(7) + (onesec_buffer(6, count) * onesec_buffer(6, count))
             Next count
             rms_chan(7) = rms_chan(7) / block_size
@@ -547,7 +547,7 @@ Partial Public Class frm_main
         End If
 
         If log_chan8 Then
-            For count = 0 To block_size
+            For count = 0 To (block_size - 1)
                 rms_chan(8) = rms_chan(8) + (onesec_buffer(7, count) * onesec_buffer(7, count))
             Next count
             rms_chan(8) = rms_chan(8) / block_size

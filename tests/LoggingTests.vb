@@ -119,7 +119,7 @@ Public Class LoggingTests
             Assert.Equal("ARC OFF", m.cmd_simulate.Text)
             Block(frm_main.sim_mode)
             Assert.Equal(1, valsafen.arc_count)
-            Assert.Equal({"ARC VOLTAGE", "60", "ARC CURRENT", "600", "15.01", "OFF"},
+            Assert.Equal({"ARC VOLTAGE", "60", "ARC CURRENT", "600", "15", "OFF"},
                          {m.lbl_ch1h.Text, m.lbl_ch1.Text, m.lbl_ch2h.Text, m.lbl_ch2.Text, m.lbl_ch3.Text, m.lbl_ch4.Text})
             ' Mono draws no line of a label's text that its box can't hold in full.
             For Each l In {m.lbl_ch1, m.lbl_ch1h, m.lbl_ch2, m.lbl_ch2h, m.lbl_ch8, m.lbl_ch8h}
@@ -390,11 +390,11 @@ Public Class LoggingTests
             AnswerMsgBox(DialogResult.Yes)
             Press(m.cmd_procdone)
             Assert.True(p.Visible)
-            Assert.Equal({"60", "600", "15.01", "INVAL"}, {p.lbl_average1.Text, p.lbl_average2.Text, p.lbl_average3.Text, p.lbl_arcenergy.Text})
+            Assert.Equal({"60", "600", "15", "INVAL"}, {p.lbl_average1.Text, p.lbl_average2.Text, p.lbl_average3.Text, p.lbl_arcenergy.Text})
             p.txt_weldlength.Text = "200"
             p.do_weldlength()
-            ' 60 V * 600.39 A * 12.5 s / 200 mm / 1000 = 2.251 kJ/mm, times 0.8 for MIG.
-            Assert.Equal({"2.251", "1.801"}, {p.lbl_arcenergy.Text, p.lbl_heatinput.Text})
+            ' 60 V * 600 A * 12.5 s / 200 mm / 1000 = 2.25 kJ/mm, times 0.8 for MIG.
+            Assert.Equal({"2.25", "1.8"}, {p.lbl_arcenergy.Text, p.lbl_heatinput.Text})
             ' Each file is the run header (as .amvinf) and its data: 3 channels, 1 arc, 3 seconds.
             Dim h = FileLen(DataFile(".amvinf"))
             Assert.Equal(h + 20 + 3 * (4 + 32 + 8) + 3 * 3 * 4, FileLen(DataFile(".amvstd")))
