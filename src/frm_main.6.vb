@@ -445,6 +445,7 @@ Partial Public Class frm_main
     End Sub
     Public Sub do_showrmsmeans(ByVal sh As Integer)
         ' Any nonzero sh shows the labels, and zero hides them.
+        lbl_rms1.Visible = (sh)
         lbl_rms2.Visible = (sh)
         lbl_rms3.Visible = (sh)
         lbl_rms4.Visible = (sh)
