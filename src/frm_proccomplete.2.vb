@@ -80,6 +80,7 @@ Partial Public Class frm_proccomplete
       ' -1 equals True, so the next click on the channel button at 266 switches to channels 5-8.
       dispch14 = -1
       display_chans14()
+      cmd_chs5to8.Text = "CHANS 5-8"
       lbl_arcduration2.Text = total_arc_duration
     End If
   End Sub
@@ -206,7 +207,7 @@ Partial Public Class frm_proccomplete
           ' 8.
           mean_proc(j + 1) = mean_proc(j + 1) + mean_arc(j, i)
         Next
-        mean_proc(j + 1) = mean_proc(j + 1) / arc_count
+        If arc_count > 0 Then mean_proc(j + 1) = mean_proc(j + 1) / arc_count
       End If
     Next
 
@@ -240,10 +241,10 @@ Partial Public Class frm_proccomplete
           pktime_proc(j + 1) = pktime_proc(j + 1) + mean_arcpktime(j, i)
           bktime_proc(j + 1) = bktime_proc(j + 1) + mean_arcbktime(j, i)
         Next
-        pklev_proc(j + 1) = pklev_proc(j + 1) / arc_count
-        bklev_proc(j + 1) = bklev_proc(j + 1) / arc_count
-        pktime_proc(j + 1) = pktime_proc(j + 1) / arc_count
-        bktime_proc(j + 1) = bktime_proc(j + 1) / arc_count
+        If arc_count > 0 Then pklev_proc(j + 1) = pklev_proc(j + 1) / arc_count
+        If arc_count > 0 Then bklev_proc(j + 1) = bklev_proc(j + 1) / arc_count
+        If arc_count > 0 Then pktime_proc(j + 1) = pktime_proc(j + 1) / arc_count
+        If arc_count > 0 Then bktime_proc(j + 1) = bktime_proc(j + 1) / arc_count
       End If
     Next
 
