@@ -10,8 +10,6 @@ Partial Public Class frm_proccomplete
 			Exit Sub
 		End If
 		
-		txtbox_curspos = Len(inpstr) 'STORE CURSOR POS = LENGTH TXTBOX
-		
 		cmd_keybd.Text = "HIDE KEYBOARD" 'CHANGE THE BUTTON CAPTION
 		form_keybd.Left = 16 'SET POS X KEYBOARD
 		form_keybd.Width = 608
@@ -34,6 +32,8 @@ Partial Public Class frm_proccomplete
 				form_keybd.Top = 148 'SET POS Y KEYBOARD
 				txt_comment.Focus() 'GIVE TEXTBOX FOCUS (JUST IN CASE)
         End Select
+		
+		txtbox_curspos = Len(inpstr) 'STORE CURSOR POS = LENGTH TXTBOX
 		
 	End Sub
 	
