@@ -110,6 +110,7 @@ Partial Public Class frm_status
             ' -1 marks channels 1-4 as showing, so the next press of cmd_chs5to8 moves to 5-8.
             dispch14 = -1
             display_chans14()
+            cmd_chs5to8.Text = "CHANS 5-8"
             lbl_arcduration2.Text = arc_duration(summary_arcno)
         End If
     End Sub
@@ -185,11 +186,11 @@ Partial Public Class frm_status
         If summary_arcno < 0 Then summary_arcno = 0
         ' summary_arcno starts at 0, so arc index 4 is shown as 5.
         lbl_arcno.Text = summary_arcno + 1 'zeroth index is shown as arc 1
-        ' When the pulse group is showing, dispch14 is cleared first so the toggle in
-        ' do_pulsedchs5to8 lands on channels 1-4 for the new arc.
+        ' When the pulse group is showing, the redraw loads both groups for the new arc and
+        ' the pulse group is then shown again with channels 1-4.
         If show_pulsed = -1 Then
-            dispch14 = 0
-            do_pulsedchs5to8()
+            do_dispstddata()
+            cmd_viewpulse_Click(cmd_viewpulse, System.EventArgs.Empty)
         Else
             do_dispstddata()
         End If
@@ -199,12 +200,13 @@ Partial Public Class frm_status
     Private Sub cmd_nextarcno_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_nextarcno.Click
         If summary_view = 0 Then
         summary_arcno = summary_arcno + 1
-        ' This clamp assumes arc_count is at least 1. With 0 it sets summary_arcno to -1.
+        ' With arc_count at 0 the index is held at 0, as in the previous-arc handler.
         If summary_arcno > arc_count - 1 Then summary_arcno = arc_count - 1
+        If summary_arcno < 0 Then summary_arcno = 0
         lbl_arcno.Text = summary_arcno + 1 'zeroth index is shown as arc 1
         If show_pulsed = -1 Then
-            dispch14 = 0
-            do_pulsedchs5to8()
+            do_dispstddata()
+            cmd_viewpulse_Click(cmd_viewpulse, System.EventArgs.Empty)
         Else
             do_dispstddata()
         End If
