@@ -548,6 +548,7 @@ Module valsafen_1
         form_main.timer_wait.Enabled = True
         wait_flag = 0
         For n = 0 To delcount - 1
+            wait_flag = 0
             ' DoEvents lets timer_wait ticks and user clicks be handled here. It also lets other
             ' event handlers run and change module state before this call returns.
             While (wait_flag = 0)
