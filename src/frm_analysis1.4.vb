@@ -611,23 +611,23 @@ Partial Public Class frm_analysis1
         Select Case ch
             Case 0
                 S = "Volts"
-                gain = gain_ch1
+                gain = file_gainch1
             Case 1
                 S = "Amps"
-                gain = gain_ch2
+                gain = file_gainch2
             Case 2
                 S = "m/min"
-                gain = gain_ch3
+                gain = file_gainch3
             Case 3
-                gain = gain_ch4
+                gain = file_gainch4
             Case 4
-                gain = gain_ch5
+                gain = file_gainch5
             Case 5
-                gain = gain_ch6
+                gain = file_gainch6
             Case 6
-                gain = gain_ch7
+                gain = file_gainch7
             Case 7
-                gain = gain_ch8
+                gain = file_gainch8
         End Select
 
 
