@@ -405,6 +405,7 @@ Public Class AnalysisDataTests
         Assert.Contains(vbLf & "11" & vbTab & CStr(file_transbuffers(0, 0, 10)) & vbTab, files("_TRANS10.TXT"))
         Assert.Contains(vbLf & "1" & vbTab & CStr(CLng(file_meandata(0, 0) * 100) / 100) & vbTab, files("_AVERAGES.TXT"))
         Assert.Contains(vbLf & "1" & vbTab & CStr(CLng(file_meanpklev(0, 0) * 100) / 100) & vbTab, files("_PEAKS.TXT"))
+        Assert.Contains("BKGND AMPLITUDE DATA FOR ARC: 1", files("_BKGNDS.TXT"))
         Assert.Contains("ARC COUNT: 2", files("_SUMMARY.TXT"))
         x.do_returntoanalysis()
         Assert.False(x.Visible)

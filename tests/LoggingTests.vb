@@ -352,6 +352,10 @@ Public Class LoggingTests
             Assert.Equal("2", s.lbl_arcduration2.Text)
             Press(s.cmd_prevarcno)
             Assert.Equal({"1", "1"}, {s.lbl_arcno.Text, s.lbl_arcduration2.Text})
+            ' The main data behind the pulse view follows the arc too.
+            Assert.True(s.group_pulsedata.Visible)
+            Press(s.cmd_viewpulse)
+            Assert.Equal("1", s.lbl_arcduration.Text)
         Finally
             Restore()
         End Try

@@ -26,7 +26,8 @@ Public Class SetupTests
             Assert.Contains("START A NEW PROCEDURE", question())
             Assert.Equal(-1, valsafen.proc_editmode)
 
-            Leave(f.txt_procname, "SETUPJOB6")
+            ' The name is typed and DONE pressed without leaving the box first.
+            f.txt_procname.Text = "SETUPJOB6"
             Leave(f.txt_operatorname, "OPERATOR6")
             Leave(f.txt_data3, "REF6")
             Leave(f.txt_data4, "DESC6")

@@ -296,6 +296,14 @@ Public Class StartScreenKeyboardTests
 
             Assert.Equal("TIG", valsafen.chan_name1)
             Assert.Equal(15.5!, valsafen.gain_ch1)
+            ' A gain box cleared and left keeps the last gain.
+            f.txt_gain1.Focus()
+            f.do_editprocdata()
+            ClearWithDelete(f.txt_gain1)
+            k.cmd_ENTER.PerformClick()
+            f.cmd_return.Focus()
+            Assert.Equal(15.5!, valsafen.gain_ch1)
+            Assert.Equal(System.Drawing.Color.DarkBlue, f.txt_gain1.BackColor)
             valsafen.form_configure.do_clearmems()
             Assert.Equal("TIG", m.lbl_ch1h.Text)
         Finally
