@@ -4,7 +4,7 @@ Imports System.Linq
 Imports System.Reflection
 
 ''' <summary>
-''' Jobs 12 to 15: analysis, data management, process summary and data export, on procedures that
+''' Analysis, data management, process summary and data export, on procedures that
 ''' the program itself logs in simulation and saves.
 ''' </summary>
 Public Class AnalysisDataTests
@@ -134,7 +134,7 @@ Public Class AnalysisDataTests
         Return values
     End Function
 
-    ' ---- job 12: analysis ----
+    ' ---- analysis ----
 
     <Fact>
     Public Sub AnalysisGraphsDrawTheLoadedArcAverages()
@@ -258,7 +258,7 @@ Public Class AnalysisDataTests
         form_analysis1.do_viewconfiguration()
     End Sub
 
-    ' ---- job 13: data management ----
+    ' ---- data management ----
 
     <Fact>
     Public Sub DataManagementListsShowsDetailsAndLoads()
@@ -346,7 +346,7 @@ Public Class AnalysisDataTests
         form_filemanagement.Hide()
     End Sub
 
-    ' ---- job 14: process summary ----
+    ' ---- process summary ----
 
     <Fact>
     Public Sub ProcessSummaryStepsArcsAndShowsPulseAndChannels5To8()
@@ -379,7 +379,7 @@ Public Class AnalysisDataTests
         form_analysis1.Hide()
     End Sub
 
-    ' ---- job 15: data export ----
+    ' ---- data export ----
 
     <Fact>
     Public Sub EachExportButtonWritesItsFileWithTheLoadedValues()

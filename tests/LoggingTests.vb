@@ -2,8 +2,8 @@ Imports System.Drawing
 Imports System.Reflection
 
 ''' <summary>
-''' Jobs 4 (main screen in simulation), 5 (card path on the stand-in), 10 (status) and 11
-''' (procedure complete), plus issue 6's listing of a saved procedure. Each test drives the main
+''' The main screen in simulation, the card path on the stand-in, status and procedure complete,
+''' and data management's listing of a saved procedure. Each test drives the main
 ''' loop one block at a time with the program's timers stopped, and puts back what it changed.
 ''' </summary>
 Public Class LoggingTests
@@ -103,7 +103,7 @@ Public Class LoggingTests
         Return "C:/VALSAFEN/DATA/" & valsafen.procedure_name & ext
     End Function
 
-    ''' <summary>Job 4: ARC ON logs an arc, the digital boxes show names and values, alarms count.</summary>
+    ''' <summary>ARC ON logs an arc, the digital boxes show names and values, alarms count.</summary>
     <Fact>
     Public Sub SimulatedArcShowsValuesOnDigitalDisplayAndCountsAlarms()
         Quiet("LOGMAIN")
@@ -136,7 +136,7 @@ Public Class LoggingTests
         End Try
     End Sub
 
-    ''' <summary>Job 4: the waveform view draws the live samples as lines, through do_chgraphs.</summary>
+    ''' <summary>The waveform view draws the live samples as lines, through do_chgraphs.</summary>
     <Fact>
     Public Sub WaveformViewDrawsLiveSamplesAsLines()
         Quiet("LOGWAVE")
@@ -153,7 +153,7 @@ Public Class LoggingTests
         End Try
     End Sub
 
-    ''' <summary>Job 4: zoom, multi view, channels 5-8 and trends each change what is drawn.</summary>
+    ''' <summary>Zoom, multi view, channels 5-8 and trends each change what is drawn.</summary>
     <Fact>
     Public Sub ZoomChannels5To8AndTrendsChangeTheGraphs()
         Quiet("LOGVIEWS")
@@ -224,7 +224,7 @@ Public Class LoggingTests
     End Sub
 
     ''' <summary>
-    ''' Job 5: with the card fitted, set-up, start, ADUNREAD and conversion of the samples; then the
+    ''' With the card fitted, set-up, start, ADUNREAD and conversion of the samples; then the
     ''' welder's bursts start and end arcs in the main loop, and PROCEDURE saves them.
     ''' </summary>
     <Fact>
@@ -266,7 +266,7 @@ Public Class LoggingTests
         End Try
     End Sub
 
-    ''' <summary>Job 5: with channel 1 off, each logged channel still reads its own slot of a frame.</summary>
+    ''' <summary>With channel 1 off, each logged channel still reads its own slot of a frame.</summary>
     <Fact>
     Public Sub CardConversionWithChannel1OffReadsEachChannelsOwnSlot()
         Quiet("LOGCARD3")
@@ -283,7 +283,7 @@ Public Class LoggingTests
         End Try
     End Sub
 
-    ''' <summary>Job 5: a card that has not been started has no block ready.</summary>
+    ''' <summary>A card that has not been started has no block ready.</summary>
     <Fact>
     Public Sub CardBlockIsNotReadyBeforeTheCardStarts()
         Quiet("LOGCARD2")
@@ -300,7 +300,7 @@ Public Class LoggingTests
         End Try
     End Sub
 
-    ''' <summary>Job 10: status of each arc, previous and next, overall view, back to logging.</summary>
+    ''' <summary>Status of each arc, previous and next, overall view, back to logging.</summary>
     <Fact>
     Public Sub StatusStepsThroughArcsAndReturnsToLogging()
         Quiet("LOGSTAT")
@@ -328,7 +328,7 @@ Public Class LoggingTests
         End Try
     End Sub
 
-    ''' <summary>Job 10: the pulse view of a pulsed process, and its channels 5-8 page.</summary>
+    ''' <summary>The pulse view of a pulsed process, and its channels 5-8 page.</summary>
     <Fact>
     Public Sub StatusPulseViewShowsPeakAndBackgroundOfThePulsedArc()
         Quiet("LOGPULSE")
@@ -380,7 +380,7 @@ Public Class LoggingTests
         End Try
     End Sub
 
-    ''' <summary>Job 11: results, heat input from the weld length, the four files, then DONE.</summary>
+    ''' <summary>Results, heat input from the weld length, the four files, then DONE.</summary>
     <Fact>
     Public Sub ProcedureCompleteComputesHeatInputAndSavesTheFiles()
         Quiet("LOGDONE")
@@ -417,7 +417,7 @@ Public Class LoggingTests
         End Try
     End Sub
 
-    ''' <summary>Job 11: a weld length that is not a number is put back to the last one.</summary>
+    ''' <summary>A weld length that is not a number is put back to the last one.</summary>
     <Fact>
     Public Sub WeldLengthThatIsNotANumberKeepsTheLastLength()
         Quiet("LOGLEN")
@@ -432,7 +432,7 @@ Public Class LoggingTests
         End Try
     End Sub
 
-    ''' <summary>Issue 6: a procedure saved by the program is listed by data management.</summary>
+    ''' <summary>A procedure saved by the program is listed by data management.</summary>
     <Fact>
     Public Sub SavedProcedureIsListedByDataManagement()
         Quiet("LOGLIST")

@@ -3,7 +3,7 @@ Imports System.Linq
 Imports System.Reflection
 
 ''' <summary>
-''' Jobs 6, 7 and 9: configure (new procedure, disk space, process and channel buttons, save and
+''' Configure (new procedure, disk space, process and channel buttons, save and
 ''' restore of the setup), advanced configuration and alarm limits. Each test puts the program's
 ''' shared state back as it found it.
 ''' </summary>
@@ -12,7 +12,7 @@ Public Class SetupTests
 
     Private Const ConfigFile As String = "C:/VALSAFEN/VALSAFEN.CFG"
 
-    ''' <summary>Job 6: a new procedure takes its details, process and channels, then locks.</summary>
+    ''' <summary>A new procedure takes its details, process and channels, then locks.</summary>
     <Fact>
     Public Sub NewProcedureTakesDetailsProcessAndChannels()
         Dim restore = KeepState()
@@ -53,7 +53,7 @@ Public Class SetupTests
         End Try
     End Sub
 
-    ''' <summary>Job 6: started with no saved setup, as on a fresh install, a process button applies its defaults.</summary>
+    ''' <summary>Started with no saved setup, as on a fresh install, a process button applies its defaults.</summary>
     <Fact>
     Public Sub ProcessButtonAppliesItsDefaultsWithNoSavedSetup()
         Dim restore = KeepState()
@@ -71,7 +71,7 @@ Public Class SetupTests
         End Try
     End Sub
 
-    ''' <summary>Job 6: the disk-space check reads the free space of the data drive.</summary>
+    ''' <summary>The disk-space check reads the free space of the data drive.</summary>
     <Fact>
     Public Sub DiskSpaceCheckPassesOnlyWithRoomOnTheDataDrive()
         Dim data = Path.GetFullPath("C:")
@@ -81,7 +81,7 @@ Public Class SetupTests
         Assert.True(valsafen.form_configure.Enabled)
     End Sub
 
-    ''' <summary>Job 6: SAVE AS DEFAULTS writes the setup; RESTORE DEFAULTS, as the start does, reads it back.</summary>
+    ''' <summary>SAVE AS DEFAULTS writes the setup; RESTORE DEFAULTS, as the start does, reads it back.</summary>
     <Fact>
     Public Sub SavedSetupComesBackOnRestore()
         Dim restore = KeepState()
@@ -124,7 +124,7 @@ Public Class SetupTests
         End Try
     End Sub
 
-    ''' <summary>Job 7: the advanced buttons set the values the logging uses, and BACK returns.</summary>
+    ''' <summary>The advanced buttons set the values the logging uses, and BACK returns.</summary>
     <Fact>
     Public Sub AdvancedButtonsSetTheLoggingValues()
         Dim restore = KeepState()
@@ -159,7 +159,7 @@ Public Class SetupTests
         End Try
     End Sub
 
-    ''' <summary>Job 7: after No Trigger, Amps brings back its level, scaled by the amps gain.</summary>
+    ''' <summary>After No Trigger, Amps brings back its level, scaled by the amps gain.</summary>
     <Fact>
     Public Sub AmpsTriggerLevelCanBeSetAfterNoTrigger()
         Dim restore = KeepState()
@@ -179,7 +179,7 @@ Public Class SetupTests
         End Try
     End Sub
 
-    ''' <summary>Job 9: a channel's alarms switch on and its four limits are stored as entered.</summary>
+    ''' <summary>A channel's alarms switch on and its four limits are stored as entered.</summary>
     <Fact>
     Public Sub AlarmChannelSwitchesOnAndStoresItsLimits()
         Dim restore = KeepState()
@@ -211,7 +211,7 @@ Public Class SetupTests
         End Try
     End Sub
 
-    ''' <summary>Job 9: text is refused, a limit above the gain is cut to it, a max below its min is raised.</summary>
+    ''' <summary>Text is refused, a limit above the gain is cut to it, a max below its min is raised.</summary>
     <Fact>
     Public Sub AlarmLimitsAreCheckedAsEntered()
         Dim restore = KeepState()
@@ -240,7 +240,7 @@ Public Class SetupTests
         End Try
     End Sub
 
-    ''' <summary>Job 9: the alarm 2 max boxes of channels 6 to 8 open the keyboard on themselves.</summary>
+    ''' <summary>The alarm 2 max boxes of channels 6 to 8 open the keyboard on themselves.</summary>
     <Fact>
     Public Sub AlarmTwoMaxBoxesOfChannels6To8OpenTheKeyboardOnThemselves()
         Dim restore = KeepState()

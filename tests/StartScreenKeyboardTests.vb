@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs 2 (language), 3 (unit details), 16 (on-screen keyboard) and 8 (channel configuration).
+''' Language, unit details, the on-screen keyboard and channel configuration.
 ''' </summary>
 Public Class StartScreenKeyboardTests
     Inherits ProgramFixture
@@ -34,7 +34,7 @@ Public Class StartScreenKeyboardTests
         GetType(frm_start).GetField("ch_langflag", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(valsafen.form_start, False)
     End Sub
 
-    ' ---- Job 2: language ----
+    ' ---- language ----
 
     <Fact>
     Public Sub LanguageNotAvailableAndNextAnsweredNoGoesBackToEnglish()
@@ -86,7 +86,7 @@ Public Class StartScreenKeyboardTests
         End Try
     End Sub
 
-    ' ---- Job 3: unit details ----
+    ' ---- unit details ----
 
     Private Shared Sub ShowDefaults(ByVal boxes As Control(), ByVal texts As String())
         valsafen.serial_num = "UK/060001" : valsafen.purchase_date = "01/01/2006" : valsafen.sw_version = 1.1
@@ -182,7 +182,7 @@ Public Class StartScreenKeyboardTests
         End Try
     End Sub
 
-    ' ---- Job 16: on-screen keyboard ----
+    ' ---- on-screen keyboard ----
 
     <Fact>
     Public Sub KeyboardTypesIntoTheConfigureNameBoxAndEnterGoesToTheOperatorBox()
@@ -262,7 +262,7 @@ Public Class StartScreenKeyboardTests
         End Try
     End Sub
 
-    ' ---- Job 8: channel configuration ----
+    ' ---- channel configuration ----
 
     <Fact>
     Public Sub ChannelNameAndGainTypedInAreStoredAndNameTheMainScreenChannel()

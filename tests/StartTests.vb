@@ -1,4 +1,4 @@
-''' <summary>Job 1: start-up from the start screen.</summary>
+''' <summary>Start-up from the start screen.</summary>
 Public Class StartTests
     Inherits ProgramFixture
 
