@@ -313,7 +313,7 @@ Partial Public Class frm_filemangement
         Dim date_variable As Date
 		
         Dim block_display As Short
-        Dim length_of_file As Integer
+        Dim savemode_code As Integer
         
         If view_backup = -1 Then
             root = "D:"
@@ -336,53 +336,53 @@ Partial Public Class frm_filemangement
 		
 		'open the peak data file
         Dim aFS As New FileStream(file_name, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
-        Dim binWriter As New BinaryReader(aFS)
+        Dim binReader As New BinaryReader(aFS)
         Try
 
         ' Fields must be read in exactly the order and types the .amvstd header was written,
         ' because BinaryReader has no field markers. Many reads only advance the stream and are
         ' overwritten by later reads. A header written in another order misreads every later
         ' field, and a shorter one throws EndOfStreamException.
-        file_datestring = binWriter.ReadString()
-        file_time = binWriter.ReadInt64()
-        file_procname = binWriter.ReadString()
-        file_comments = RTrim(binWriter.ReadString())
-        min_temp = binWriter.ReadSingle()
-        file_comments = RTrim(binWriter.ReadString())
-        file_comments = RTrim(binWriter.ReadString())
-        file_comments = RTrim(binWriter.ReadString())
-        file_comments = RTrim(binWriter.ReadString())
+        file_datestring = binReader.ReadString()
+        file_time = binReader.ReadInt64()
+        file_procname = binReader.ReadString()
+        file_comments = RTrim(binReader.ReadString())
+        min_temp = binReader.ReadSingle()
+        file_comments = RTrim(binReader.ReadString())
+        file_comments = RTrim(binReader.ReadString())
+        file_comments = RTrim(binReader.ReadString())
+        file_comments = RTrim(binReader.ReadString())
         ' The second date string read replaces the one read at the start, and this trimmed value
         ' is the one displayed.
-        file_datestring = RTrim(binWriter.ReadString())
-        file_comments = binWriter.ReadString()
-        file_zcomments = RTrim(binWriter.ReadString())
-        file_operatorname = RTrim(binWriter.ReadString())
-        file_refno = RTrim(binWriter.ReadString())
-        file_description = RTrim(binWriter.ReadString())
+        file_datestring = RTrim(binReader.ReadString())
+        file_comments = binReader.ReadString()
+        file_zcomments = RTrim(binReader.ReadString())
+        file_operatorname = RTrim(binReader.ReadString())
+        file_refno = RTrim(binReader.ReadString())
+        file_description = RTrim(binReader.ReadString())
         ' This last read is the comments value that is kept. The earlier file_comments reads only
         ' skip fields.
-        file_comments = RTrim(binWriter.ReadString())
-        file_weldproc = binWriter.ReadInt32()
+        file_comments = RTrim(binReader.ReadString())
+        file_weldproc = binReader.ReadInt32()
         ' file_processpulsed and file_processac are not locals, so these values persist after this
         ' screen and are replaced each time another entry's details are shown.
-        file_processpulsed = binWriter.ReadInt32()
-        file_processac = binWriter.ReadInt32()
-        file_flag = binWriter.ReadBoolean()
-        file_flag = binWriter.ReadBoolean()
-        file_flag = binWriter.ReadBoolean()
-        file_flag = binWriter.ReadBoolean()
-        file_flag = binWriter.ReadBoolean()
-        file_flag = binWriter.ReadBoolean()
-        file_flag = binWriter.ReadBoolean()
-        file_flag = binWriter.ReadBoolean()
+        file_processpulsed = binReader.ReadInt32()
+        file_processac = binReader.ReadInt32()
+        file_flag = binReader.ReadBoolean()
+        file_flag = binReader.ReadBoolean()
+        file_flag = binReader.ReadBoolean()
+        file_flag = binReader.ReadBoolean()
+        file_flag = binReader.ReadBoolean()
+        file_flag = binReader.ReadBoolean()
+        file_flag = binReader.ReadBoolean()
+        file_flag = binReader.ReadBoolean()
         ' The last field holds the save mode code, mapped below: 1 standard, 2 standard+transient,
         ' 3 transient full, anything else reported as a file error.
-        length_of_file = binWriter.ReadInt32()
+        savemode_code = binReader.ReadInt32()
      
         ' The reader and stream are closed before any box is updated.
         Finally
-        binWriter.Close()
+        binReader.Close()
         aFS.Close()
         End Try
 
@@ -406,7 +406,7 @@ Partial Public Class frm_filemangement
 
         txt_zcomments.Text = file_comments
 
-        Select Case length_of_file
+        Select Case savemode_code
 
             Case 1 : txt_savemode.Text = "STANDARD"
 
