@@ -108,11 +108,11 @@ Partial Public Class frm_filemangement
         Dim remp_str As String
         Dim temp_str9 As String
         Dim string_len As Integer
-        filename_str = CStr(txt_procname.Text)
+        filename_str = txt_procname.Text
         If view_backup = -1 Then
-            tempchan_str = CStr("D:")
+            tempchan_str = "D:"
         Else
-            tempchan_str = CStr("C:")
+            tempchan_str = "C:"
         End If
         ' The drive follows the backup flag: -1 reads from D:, any other value from C:. The folder
         ' and extension must match where the run files are saved.
@@ -304,11 +304,11 @@ print_transgot:
         Dim section_loop2 As Short
         Dim remp_str As String
         Dim string_len As Integer
-        filename_str = CStr(txt_procname.Text)
+        filename_str = txt_procname.Text
         If view_backup = -1 Then
-            tempchan_str = CStr("D:")
+            tempchan_str = "D:"
         Else
-            tempchan_str = CStr("C:")
+            tempchan_str = "C:"
         End If
         trans_str = tempchan_str + "/VALSAFEN/DATA/" + filename_str + ".amvtr10"
         If System.IO.File.Exists(trans_str) = False Then

@@ -635,10 +635,10 @@ Partial Public Class frm_keybd
 
 		If caps_on = - 1 Then
 
-			inpstr = inpstr & CStr("Q")
+			inpstr = inpstr & "Q"
 		Else
 
-			inpstr = inpstr & CStr("q")
+			inpstr = inpstr & "q"
 		End If
 		a1.Text = inpstr
 
@@ -648,10 +648,10 @@ Partial Public Class frm_keybd
 
 		If caps_on = - 1 Then
 
-			inpstr = inpstr & CStr("-")
+			inpstr = inpstr & "-"
 		Else
 
-			inpstr = inpstr & CStr("-")
+			inpstr = inpstr & "-"
 		End If
 		a1.Text = inpstr
 
@@ -664,10 +664,10 @@ Partial Public Class frm_keybd
 
 		If caps_on = - 1 Then
 
-			inpstr = inpstr & CStr("_")
+			inpstr = inpstr & "_"
 		Else
 
-			inpstr = inpstr & CStr("_")
+			inpstr = inpstr & "_"
 		End If
 		a1.Text = inpstr
 
