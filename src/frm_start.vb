@@ -163,12 +163,15 @@ Public Class frm_start
     End Sub
 
 
+    Private Const passwd_salt As String = "tdxLRNLPRCQQ+uh/kw2Q+A=="
+    Private Const passwd_hash As String = "F7g/u3QFpDHc5dGdDp98vMwbO54mWiFqvRld9pKkcyk="
     ''' <summary>
     ''' Called on Enter and again on LostFocus. A failed check hides every edit control and blocks
-    ''' for 2 s while the message shows.
+    ''' for 2 s while the message shows. The password is held only as its PBKDF2 hash (HMAC-SHA1,
+    ''' 10000 rounds) with passwd_salt.
     ''' </summary>
     Public Sub do_passwdCheck()
-        If (txt_passwd.Text = "syvora2005") Then
+        If (Convert.ToBase64String(New System.Security.Cryptography.Rfc2898DeriveBytes(txt_passwd.Text, Convert.FromBase64String(passwd_salt), 10000).GetBytes(32)) = passwd_hash) Then
             txt_serialnum.Visible = True
             txt_lastcaldate.Visible = True
             txt_nextcaldate.Visible = True
