@@ -53,6 +53,8 @@ Partial Public Class frm_analysis1
                     ' disp_arcno counts from 1 while file_arcduration is indexed from 0, hence
                     ' arccount - 1.
                     For arccount = disp_arcno To file_arccount
+                        ' Each later arc is replayed from its own first block.
+                        If arccount > disp_arcno Then disp_block = 0
                         disp_arcno = arccount
                         lbl_arcno.Text = CStr(arccount) & " OF " & CStr(file_arccount)
                         lbl_arcnum.Text = CStr(arccount) & " OF " & CStr(file_arccount)
@@ -85,6 +87,8 @@ Partial Public Class frm_analysis1
                     ' Backward replay has no sample cap and walks arcs down to 1 and blocks down
                     ' to 0.
                     For arccount = disp_arcno To 1 Step -1
+                        ' Each earlier arc is replayed from its own last block.
+                        If arccount < disp_arcno Then disp_block = file_arcduration(arccount - 1) - 1
                         disp_arcno = arccount
                         lbl_arcno.Text = CStr(arccount) & " OF " & CStr(file_arccount)
                         lbl_arcnum.Text = CStr(arccount) & " OF " & CStr(file_arccount)
