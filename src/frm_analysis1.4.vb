@@ -556,6 +556,13 @@ Partial Public Class frm_analysis1
         Next
         curveX(discount) = curveX(discount - 1)
 
+        ' The band between upperY and lowerY is the channel's red alarm limits from the file.
+        For i = 0 To file_blocksize
+            zoneX(i) = curveX(i)
+            upperY(i) = file_alarm1max(ch)
+            lowerY(i) = file_alarm1min(ch)
+        Next
+
         cz = New XYChart(508, 444, &HC0C0C0, &H0, 1)
 
         Select Case ch

@@ -62,6 +62,14 @@ Partial Public Class frm_analysis1
             curveX(c) = CDbl(c)
         Next
 
+        ' The band between upperY and lowerY is the channel's red alarm limits from the file.
+        ReDim upperY(arcsamples), lowerY(arcsamples), zoneX(arcsamples)
+        For c = 0 To dsets
+            zoneX(c) = curveX(c)
+            upperY(c) = file_alarm1max(ch)
+            lowerY(c) = file_alarm1min(ch)
+        Next
+
         ' Create a blank chart
         Dim c1 As New XYChart(508, 444, &HC0C0C0, 0, 1)
 

@@ -589,6 +589,13 @@ Partial Public Class frm_main
 
         curveX(gr_n) = curveX(gr_n - 1)
 
+        ' The band between upperY and lowerY is the channel's red alarm limits.
+        For icnt = 0 To 256
+            zoneX(icnt) = curveX(icnt)
+            upperY(icnt) = chan_alarm1max(ch + 1)
+            lowerY(icnt) = chan_alarm1min(ch + 1)
+        Next icnt
+
         '   Set PLOT AREAS, GAIN & TITLES & COLORS....
         c = New XYChart(508, 444, &HC0C0C0, 0, 1)
         Select Case ch
@@ -663,7 +670,6 @@ Partial Public Class frm_main
         s.setLineWidth(1)
 
         r = c.addLineLayer2()
-        ' After the ReDim above, upperY, lowerY and zoneX hold only zeros.
         r.addDataSet(upperY, &H338033, "")
         r.addDataSet(lowerY, &H338033)
         r.setXData(zoneX)

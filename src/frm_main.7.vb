@@ -30,6 +30,14 @@ Partial Public Class frm_main
         For i = 1 To valsafen.arc_duration(valsafen.arc_count - 1)
             curveX(i) = i
         Next i
+
+        ' The band between upperY and lowerY is the channel's red alarm limits.
+        ReDim upperY(UBound(curveX)), lowerY(UBound(curveX)), zoneX(UBound(curveX))
+        For i = 0 To UBound(curveX)
+            zoneX(i) = curveX(i)
+            upperY(i) = valsafen.chan_alarm1max(ch + 1)
+            lowerY(i) = valsafen.chan_alarm1min(ch + 1)
+        Next i
         w = New ChartDirector.XYChart(498 + 10, 434 + 10, &HC0C0C0, &H0, 1)
 
         ' ch must be 0 to 7. Any other value leaves the name empty and gain at 0, which gives an

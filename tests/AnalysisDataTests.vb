@@ -213,6 +213,8 @@ Public Class AnalysisDataTests
         Assert.Equal("DISPLAY " & file_chname1, form_analysis1.lbl_zoomreqd.Text)
         form_analysis1.do_dispnewzoom()
         Assert.True(form_analysis1.WinChartViewer5.Visible)
+        ' The file's red alarm limits for volts shade a green band on the zoomed arc averages.
+        Assert.InRange(ZoomColumnPixels(form_analysis1.WinChartViewer5.Image), CInt(file_alarm1max(0) - file_alarm1min(0)) * 3, 398)
         form_analysis1.do_zoomprev()
         Assert.Equal("DISPLAY CHANNELS 1-4", form_analysis1.lbl_zoomreqd.Text)
         LoadProcedure("ANPULSE")
@@ -237,6 +239,8 @@ Public Class AnalysisDataTests
         form_analysis1.do_zoomnext()
         form_analysis1.do_dispnewzoom()
         Assert.True(form_analysis1.WinChartViewer5.Visible)
+        ' And on the zoomed block waveform.
+        Assert.InRange(ZoomColumnPixels(form_analysis1.WinChartViewer5.Image), CInt(file_alarm1max(0) - file_alarm1min(0)) * 3, 398)
         form_analysis1.timer_restoreoption.Enabled = False
         form_analysis1.do_digital()
         form_analysis1.Hide()

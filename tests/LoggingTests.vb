@@ -160,10 +160,15 @@ Public Class LoggingTests
         Try
             m.do_waveform()
             Block(True)
+            valsafen.chan_alarm1min(1) = 30 : valsafen.chan_alarm1max(1) = 90
             m.do_zoomch1()
             ' Zoomed volts, 80 on a 0 to 100 axis of 398 rows from 20: row 100.
             Assert.True(m.WinChartViewer5.Visible And Not m.WinChartViewer1.Visible)
             Assert.True(LinePixels(m.WinChartViewer5.Image, True, 98, 102) > 200)
+            ' The red alarm limits, 30 to 90 V (rows 298 to 60), shade a green band, and the 40 to
+            ' 80 V curve inside them is marked nowhere in red.
+            Assert.InRange(ZoomColumnPixels(m.WinChartViewer5.Image), 200, 240)
+            Assert.Equal(0, ZoomColumnPixels(m.WinChartViewer5.Image, True))
             m.do_unzoom()
             Assert.True(m.WinChartViewer1.Visible And Not m.WinChartViewer5.Visible)
             ' Channel 5 logged and flat at 5 of its 0 to gain/2 axis: a full line across the plot.
@@ -185,6 +190,10 @@ Public Class LoggingTests
             ' Trend of the volts means, 60 of 100: row 92.
             Assert.Equal(2, valsafen.displaymode)
             Assert.True(LinePixels(m.WinChartViewer1.Image, True, 90, 94) > 100)
+            ' The zoomed trend, redrawn by the next block, shades the same band.
+            m.do_zoomch1()
+            Block(True)
+            Assert.InRange(ZoomColumnPixels(m.WinChartViewer5.Image), 200, 240)
         Finally
             Restore()
         End Try

@@ -61,4 +61,17 @@ Public MustInherit Class ProgramFixture
         t.Start()
         Return seen
     End Function
+
+    ''' <summary>
+    ''' Pixels of the middle column of a zoomed chart's plot (rows 21 to 417) that are the alarm
+    ''' band's green (half-transparent 99FF99) or, with red, the fill marking the curve above it.
+    ''' </summary>
+    Protected Shared Function ZoomColumnPixels(ByVal img As Drawing.Image, Optional ByVal red As Boolean = False) As Integer
+        Dim bmp = CType(img, Drawing.Bitmap), n = 0
+        For y = 21 To 417
+            Dim c = bmp.GetPixel(bmp.Width \ 2, y)
+            If If(red, c.R = 255 AndAlso c.G = 0, c.G = 255 AndAlso c.R < 230) Then n += 1
+        Next
+        Return n
+    End Function
 End Class
